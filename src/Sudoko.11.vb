@@ -1,0 +1,4 @@
+Partial Public Class Sudoko
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,234 @@
+Partial Public Class Sudoko
+    Inherits Form
+
+    ''' <summary>
+    ''' Looks for groups of anzahl cells in each row, column and box, and either deletes
+    ''' (delete) or colours the overlapping candidates in the other cells of that unit. Returns
+    ''' True only if display mode coloured a group red.
+    ''' </summary>
+    Private Function show_allDQuads(ByVal delete As Boolean, ByVal anzahl As Integer) As Boolean
+        ' Sucht in Kanten und Quadraten Gruppen von "anzahl" Feldern mit passenden Restkandidaten
+        ' und streicht (delete) oder markiert diese Kandidaten in den übrigen Feldern.
+
+        Dim quadrat, startSpalte, startZeile As Integer
+        Dim abweichend, gefunden As Boolean
+        Dim treffer As Integer                               ' Anzahl der Felder in der Gruppe
+        Dim delete_lock, markiert As Boolean                 ' markiert: Rückgabewert
+        Dim i, k, spalte, spalte2 As Integer
+        Dim zeile, zeile2 As Integer
+        Const arrMin As Integer = 10
+        Dim arrZaehl As Array = Array.CreateInstance(GetType(Integer), arrMin)
+        Dim arrBool As Array = Array.CreateInstance(GetType(Boolean), arrMin, arrMin)
+        Dim arrBool2 As Array = Array.CreateInstance(GetType(Boolean), arrMin, arrMin)
+        Dim arrBool3 As Array = Array.CreateInstance(GetType(Boolean), arrMin, arrMin, arrMin)
+        Dim arrZaehl2 As Array = Array.CreateInstance(GetType(Integer), anzahl)
+        Dim arrZaehl4 As Array = Array.CreateInstance(GetType(Integer), anzahl)
+        Dim arrZaehl6 As Array = Array.CreateInstance(GetType(Integer), anzahl)
+        Dim kandidaten As String                             ' Relais für den Kandidatenstring
+
+        ' Überprüfe alle Y-Kanten
+        For zeile = 1 To 9
+            ' Reset only once per row, not per seed cell. After one group in the row affects a
+            ' cell, later groups in the same row are also marked red.
+            delete_lock = False
+            For spalte = 1 To 9
+                ' Each cell with exactly anzahl candidates starts a fresh group. Index 0 of
+                ' arrZaehl4 is that seed cell.
+                treffer = 0
+                If arrFeld(zeile, spalte).length = anzahl Then arrZaehl4(treffer) = spalte : treffer = 1 : kandidaten = arrFeld(zeile, spalte)
+                If treffer = 1 Then
+                    For spalte2 = 1 To 9
+                        If spalte <> spalte2 Then
+                            ' Cells with one candidate or more than anzahl candidates can
+                            ' never join the group.
+                            If arrFeld(zeile, spalte2).length <= anzahl And arrFeld(zeile, spalte2).length > 1 Then
+                                If spalte <> spalte2 Then
+                                    abweichend = Not check_SubMenge(kandidaten, arrFeld(zeile, spalte2))
+                                    If Not abweichend Then arrZaehl4(treffer) = spalte2 : treffer += 1
+                                End If
+                            End If
+                        End If
+                    Next
+
+                    ' The group counts only if exactly anzahl cells matched, the seed
+                    ' included.
+                    If treffer = anzahl Then
+                        For spalte2 = 1 To 9
+                            gefunden = False
+                            ' The group's own cells are skipped, so only the other cells in
+                            ' the row are touched.
+                            For i = 0 To treffer - 1
+                                If arrZaehl4(i) = spalte2 Then gefunden = True
+                            Next
+                            If Not gefunden Then
+                                ' Only cells that check_SchnittMenge reports for the group's
+                                ' candidates are changed.
+                                gefunden = check_SchnittMenge(arrFeld(zeile, spalte2), kandidaten)
+                                If gefunden Then
+                                    If delete Then
+                                        ' Delete mode passes the cell to erase_Kandidat.
+                                        ' Display mode below only recolours.
+                                        erase_Kandidat(kandidaten, arrFeld(zeile, spalte2), zeile, spalte2, arrTBox(zeile, spalte2))
+                                    Else
+                                        arrTBox(zeile, spalte2).forecolor = Color.Orange
+                                        gefunden = True
+                                    End If
+                                    delete_lock = True
+                                End If
+                            End If
+                        Next
+
+                        ' Felder der Gruppe rot markieren, wenn in der Kante ein Kandidat betroffen war
+                        If delete_lock Then
+                            For k = 0 To anzahl - 1
+                                If Not delete Then
+                                    markiert = True
+                                    arrTBox(zeile, arrZaehl4(k)).forecolor = Color.Red
+                                    arrTBox(zeile, arrZaehl4(k)).forecolor = Color.Red
+                                    arrTBox(zeile, arrZaehl4(k)).forecolor = Color.Red
+                                End If
+                            Next
+                        End If
+                    End If
+                End If
+            Next
+        Next
+
+        ' Überprüfe alle X-Kanten
+        For spalte = 1 To 9
+            ' Reset once per column, with the same carry-over to later groups as in the rows.
+            delete_lock = False
+            For zeile = 1 To 9
+                treffer = 0
+                ' arrZaehl2 holds the group's row numbers here. Index 0 is the seed cell.
+                If arrFeld(zeile, spalte).length = anzahl Then arrZaehl2(treffer) = zeile : treffer = 1 : kandidaten = arrFeld(zeile, spalte)
+                If treffer = 1 Then
+                    For zeile2 = 1 To 9
+                        If arrFeld(zeile2, spalte).length <= anzahl And arrFeld(zeile2, spalte).length > 1 Then
+                            If zeile <> zeile2 Then
+                                abweichend = Not check_SubMenge(kandidaten, arrFeld(zeile2, spalte))
+                                If Not abweichend Then arrZaehl2(treffer) = zeile2 : treffer += 1
+                            End If
+                        End If
+                    Next
+
+                    ' Same rule as for rows: exactly anzahl cells, the seed included.
+                    If treffer = anzahl Then
+                        For zeile2 = 1 To 9
+                            gefunden = False
+                            For i = 0 To treffer - 1
+                                If arrZaehl2(i) = zeile2 Then gefunden = True
+                            Next
+                            If Not gefunden Then
+                                gefunden = check_SchnittMenge(arrFeld(zeile2, spalte), kandidaten)
+                                If gefunden Then
+                                    If delete Then
+                                        erase_Kandidat(kandidaten, arrFeld(zeile2, spalte), zeile2, spalte, arrTBox(zeile2, spalte))
+                                    Else
+                                        arrTBox(zeile2, spalte).forecolor = Color.Orange
+                                        gefunden = True
+                                    End If
+                                    delete_lock = True
+                                End If
+                            End If
+                        Next
+
+                        ' Felder der Gruppe rot markieren, wenn in der Kante ein Kandidat betroffen war
+                        If delete_lock Then
+                            For k = 0 To anzahl - 1
+                                If Not delete Then
+                                    markiert = True
+                                    arrTBox(arrZaehl2(k), spalte).forecolor = Color.Red
+                                    arrTBox(arrZaehl2(k), spalte).forecolor = Color.Red
+                                    arrTBox(arrZaehl2(k), spalte).forecolor = Color.Red
+                                End If
+                            Next
+                        End If
+                    End If
+                End If
+            Next
+        Next
+
+        ' Überprüfe alle Quadrate
+        For quadrat = 1 To 9
+            ' Reset once per box, with the same carry-over to later groups as in the rows.
+            delete_lock = False
+            ' Box 1 to 3 start in row 1, box 4 to 6 in row 4, box 7 to 9 in row 7. For
+            ' example, quadrat 5 gives Int(4 / 3) * 3 + 1 = 4.
+            startZeile = Int((quadrat - 1) / 3) * 3 + 1
+            startSpalte = (quadrat - 1) Mod 3 * 3 + 1
+            For zeile = startZeile To startZeile + 2
+                For spalte = startSpalte To startSpalte + 2
+                    treffer = 0
+                    If arrFeld(zeile, spalte).length = anzahl Then
+                        ' Box groups store a row in arrZaehl2 and a column in arrZaehl4 at the
+                        ' same index. Both are compared as a pair further down.
+                        arrZaehl2(treffer) = zeile
+                        arrZaehl4(treffer) = spalte
+                        treffer = 1
+                        kandidaten = arrFeld(zeile, spalte)
+                    End If
+
+                    If treffer = 1 Then
+                        For spalte2 = startSpalte To startSpalte + 2
+                            For zeile2 = startZeile To startZeile + 2
+                                If arrFeld(zeile2, spalte2).length <= anzahl And arrFeld(zeile2, spalte2).length > 1 Then
+                                    If Not (spalte = spalte2) And Not (zeile = zeile2) Then
+                                        abweichend = Not check_SubMenge(kandidaten, arrFeld(zeile2, spalte2))
+                                        If Not abweichend Then
+                                            arrZaehl2(treffer) = zeile2
+                                            arrZaehl4(treffer) = spalte2
+                                            treffer += 1
+                                        End If
+                                    End If
+                                End If
+                            Next
+                        Next
+
+                        If treffer = anzahl Then
+                            For spalte2 = startSpalte To startSpalte + 2
+                                For zeile2 = startZeile To startZeile + 2
+                                    gefunden = False
+                                    For i = 0 To treffer - 1
+                                        ' A cell is a group member only if row and column
+                                        ' match at the same index.
+                                        If arrZaehl2(i) = zeile2 And arrZaehl4(i) = spalte2 Then gefunden = True
+                                    Next
+                                    If Not gefunden Then
+                                        gefunden = check_SchnittMenge(arrFeld(zeile2, spalte2), kandidaten)
+                                        If gefunden Then
+                                            If delete Then
+                                                erase_Kandidat(kandidaten, arrFeld(zeile2, spalte2), zeile2, spalte2, arrTBox(zeile2, spalte2))
+                                            Else
+                                                arrTBox(zeile2, spalte2).forecolor = Color.Orange
+                                                gefunden = True
+                                            End If
+                                            ' Set as soon as any cell in the box was affected.
+                                            ' The red marking below depends on it.
+                                            delete_lock = True
+                                        End If
+                                    End If
+                                Next
+                            Next
+
+                            ' Felder der Gruppe rot markieren, wenn im Quadrat ein Kandidat betroffen war
+                            If delete_lock Then
+                                For k = 0 To anzahl - 1
+                                    If Not delete Then
+                                        markiert = True
+                                        arrTBox(arrZaehl2(k), arrZaehl4(k)).forecolor = Color.Red
+                                        arrTBox(arrZaehl2(k), arrZaehl4(k)).forecolor = Color.Red
+                                        arrTBox(arrZaehl2(k), arrZaehl4(k)).forecolor = Color.Red
+                                    End If
+                                Next
+                            End If
+                        End If
+                    End If
+                Next
+            Next
+        Next
+        ' markiert is set only when delete is False, so delete mode always returns False.
+        Return markiert
+
+    End Function
+End Class
