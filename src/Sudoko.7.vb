@@ -231,4 +231,76 @@ Partial Public Class Sudoko
         Return markiert
 
     End Function
+
+    ''' <summary>
+    ''' Looks for hidden groups: anzahl digits that, in a row, column or box, occur as candidates in
+    ''' exactly anzahl open cells. Their other candidates are deleted (delete) or the group is
+    ''' coloured: cells with other candidates orange, the rest red. Returns True only if display mode
+    ''' found a group with something to remove.
+    ''' </summary>
+    Private Function show_allVQuads(ByVal delete As Boolean, ByVal anzahl As Integer) As Boolean
+        ' Sucht in Kanten und Quadraten "anzahl" Ziffern, die nur in "anzahl" Feldern vorkommen,
+        ' und streicht (delete) oder markiert die übrigen Kandidaten dieser Felder.
+
+        Dim einheit, maske, ziffer, i, treffer As Integer
+        Dim ziffern, andere, gruppe As String                ' Ziffern der Gruppe, alle übrigen, Kandidaten der Felder
+        Dim abweichend, markiert As Boolean                  ' markiert: Rückgabewert
+        Dim arrZeile As Array = Array.CreateInstance(GetType(Integer), 9)
+        Dim arrSpalte As Array = Array.CreateInstance(GetType(Integer), 9)
+        Dim arrGruppe As Array = Array.CreateInstance(GetType(Boolean), 9)
+
+        ' Einheiten 0 bis 8 sind die Zeilen, 9 bis 17 die Spalten, 18 bis 26 die Quadrate
+        For einheit = 0 To 26
+            For i = 0 To 8
+                If einheit < 9 Then
+                    arrZeile(i) = einheit + 1 : arrSpalte(i) = i + 1
+                ElseIf einheit < 18 Then
+                    arrZeile(i) = i + 1 : arrSpalte(i) = einheit - 8
+                Else
+                    arrZeile(i) = Int((einheit - 18) / 3) * 3 + Int(i / 3) + 1
+                    arrSpalte(i) = ((einheit - 18) Mod 3) * 3 + (i Mod 3) + 1
+                End If
+            Next
+
+            ' Jede Bitmaske von 1 bis 511 ist eine Ziffernmenge, nur die mit "anzahl" Ziffern zählen
+            For maske = 1 To 511
+                ziffern = "" : andere = ""
+                For ziffer = 1 To 9
+                    If (maske And (1 << (ziffer - 1))) <> 0 Then ziffern &= ziffer.ToString Else andere &= ziffer.ToString
+                Next
+                If ziffern.Length = anzahl Then
+                    ' offene Felder, in denen eine Ziffer der Menge Kandidat ist
+                    treffer = 0 : gruppe = "" : abweichend = False
+                    For i = 0 To 8
+                        arrGruppe(i) = arrFeld(arrZeile(i), arrSpalte(i)).length > 1 AndAlso check_SchnittMenge(arrFeld(arrZeile(i), arrSpalte(i)), ziffern)
+                        If arrGruppe(i) Then
+                            treffer += 1
+                            gruppe &= arrFeld(arrZeile(i), arrSpalte(i))
+                            If Not check_SubMenge(ziffern, arrFeld(arrZeile(i), arrSpalte(i))) Then abweichend = True
+                        End If
+                    Next
+
+                    ' Gruppe, wenn jede Ziffer vorkommt, alle in genau "anzahl" Feldern, und ein
+                    ' Feld noch andere Kandidaten hat
+                    If treffer = anzahl And check_SubMenge(gruppe, ziffern) And abweichend Then
+                        For i = 0 To 8
+                            If arrGruppe(i) Then
+                                If delete Then
+                                    erase_Kandidat(andere, arrFeld(arrZeile(i), arrSpalte(i)), arrZeile(i), arrSpalte(i), arrTBox(arrZeile(i), arrSpalte(i)))
+                                ElseIf check_SubMenge(ziffern, arrFeld(arrZeile(i), arrSpalte(i))) Then
+                                    arrTBox(arrZeile(i), arrSpalte(i)).forecolor = Color.Red
+                                Else
+                                    arrTBox(arrZeile(i), arrSpalte(i)).forecolor = Color.Orange
+                                End If
+                            End If
+                        Next
+                        If Not delete Then markiert = True
+                    End If
+                End If
+            Next
+        Next
+        ' markiert is set only when delete is False, so delete mode always returns False.
+        Return markiert
+
+    End Function
 End Class
