@@ -1,0 +1,46 @@
+Public Class TechnikTests
+    Inherits Bedienung
+
+    ' Row 1 starts with a hidden group; its other cells hold none of the group's digits.
+    <Theory>
+    <InlineData("btnShowVTwin", "btnElimVTwKand", "125 12", "3456789", "12 12")>
+    <InlineData("btnShowVTriple", "btnElimVTrpKand", "125 12 236", "456789", "12 12 23")>
+    <InlineData("btnShowVQuad", "btnElimVQdKand", "125 12 34 346", "56789", "12 12 34 34")>
+    Public Sub VersteckteGruppe_WirdMarkiertUndBereinigt(show As String, elim As String, gruppe As String, rest As String, bereinigt As String)
+        Dim zellen = gruppe.Split(" "c), nachher = bereinigt.Split(" "c)
+        For s = 1 To 9
+            Eingeben(1, s, If(s <= zellen.Length, zellen(s - 1), rest))
+        Next
+
+        Klick(Knopf(show))
+        For s = 1 To zellen.Length
+            Assert.Equal(If(zellen(s - 1) = nachher(s - 1), Color.Red, Color.Orange), Zelle(1, s).ForeColor)
+        Next
+        Assert.Equal(Color.Black, Zelle(1, 9).ForeColor)
+        Assert.True(Knopf(elim).Enabled)
+
+        Klick(Knopf(elim))
+        Assert.Equal(String.Join(" ", nachher.Concat(Enumerable.Repeat(rest, 9 - zellen.Length))), Zeile(1))
+        Assert.Equal("123456789", Zelle(2, 1).Text)
+    End Sub
+
+    ' Block 5 holds 1 and 2 only in r4s4 and r6s6, which share no row or column.
+    <Fact>
+    Public Sub VersteckterZwilling_ImBlock()
+        For z = 4 To 6
+            For s = 4 To 6
+                Eingeben(z, s, "3456789")
+            Next
+        Next
+        Eingeben(4, 4, "125")
+        Eingeben(6, 6, "12")
+
+        Klick(f.btnShowVTwin)
+        Assert.Equal(Color.Orange, Zelle(4, 4).ForeColor)
+        Assert.Equal(Color.Red, Zelle(6, 6).ForeColor)
+
+        Klick(f.btnElimVTwKand)
+        Assert.Equal("12", Zelle(4, 4).Text)
+        Assert.Equal("3456789", Zelle(5, 5).Text)
+    End Sub
+End Class
