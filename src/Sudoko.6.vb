@@ -23,7 +23,7 @@ Partial Public Class Sudoko
         For aktZeile = 1 To 9
             ' First row of the frame. Example: aktZeile = 5 gives Int(4 / 3) * 3 + 1 = 4.
             minZeile = Int((aktZeile - 1) / 3) * 3 + 1 '1,1,1,4,4,4,7,7,7
-            minSpalte = (aktZeile - 1) Mod 3 * 3 + 1 '1,4,7,1,4,7,1,4,7
+            minSpalte = ((aktZeile - 1) Mod 3) * 3 + 1 '1,4,7,1,4,7,1,4,7
 
             For z = 1 To 9
                 ' Index 0 is never used; rows, columns and digits 1..9 index the arrays directly,

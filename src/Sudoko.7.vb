@@ -156,7 +156,7 @@ Partial Public Class Sudoko
             ' Box 1 to 3 start in row 1, box 4 to 6 in row 4, box 7 to 9 in row 7. For
             ' example, quadrat 5 gives Int(4 / 3) * 3 + 1 = 4.
             startZeile = Int((quadrat - 1) / 3) * 3 + 1
-            startSpalte = (quadrat - 1) Mod 3 * 3 + 1
+            startSpalte = ((quadrat - 1) Mod 3) * 3 + 1
             For zeile = startZeile To startZeile + 2
                 For spalte = startSpalte To startSpalte + 2
                     treffer = 0

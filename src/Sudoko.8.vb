@@ -268,7 +268,7 @@ Partial Public Class Sudoko
             'bool Ziffer_Ok setzen, je nachdem ob Ziffer in Randreihe vorhanden ist
             ' (oder bereits ausgeschlossen)
             bl_zeile = CInt(Microsoft.VisualBasic.Int((aussenR - 1) / 3) * 3 + 1)
-            bl_spalte = (aussenR - 1) Mod 3 * 3 + 1
+            bl_spalte = ((aussenR - 1) Mod 3) * 3 + 1
 
             'alle Felder in einer Blockreihe durchgehen
             For z As Integer = bl_zeile To bl_zeile + 2
@@ -392,7 +392,7 @@ Partial Public Class Sudoko
             'bool Ziffer_Ok setzen, je nachdem ob Ziffer in Randreihe vorhanden ist
             ' (oder bereits ausgeschlossen)
             bl_zeile = CInt(Microsoft.VisualBasic.Int((aussenR - 1) / 3) * 3 + 1)
-            bl_spalte = (aussenR - 1) Mod 3 * 3 + 1
+            bl_spalte = ((aussenR - 1) Mod 3) * 3 + 1
 
             'alle Felder in einer Blockreihe durchgehen
             For z As Integer = bl_zeile To bl_zeile + 2

@@ -1,6 +1,37 @@
 Public Class TechnikTests
     Inherits Bedienung
 
+    <Fact>
+    Public Sub DirekteSperren_ZeigenDieLinienDerZifferUndXBlendetSieAus()
+        Klick(f.btnBeispiel)
+        Klick(f.btn7)
+
+        ' The sample holds 7 in r3s8, r4s2, r8s1 and r9s6.
+        Assert.True(f.LinieZ3.Visible And f.LinieZ4.Visible And f.LinieZ8.Visible And f.LinieZ9.Visible)
+        Assert.True(f.LinieS8.Visible And f.LinieS2.Visible And f.LinieS1.Visible And f.LinieS6.Visible)
+        Assert.False(f.LinieZ1.Visible Or f.LinieS3.Visible)
+        Assert.True(f.btnFillScan.Enabled)
+
+        Klick(f.btnX)
+        Assert.False(f.LinieZ3.Visible Or f.LinieS8.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub EinzelKandidat_WirdRotAngezeigtUndEingesetzt()
+        Klick(f.btnBeispiel)
+        Klick(f.btn7)
+        Klick(f.btnFillScan)
+        Assert.Equal("7", Zelle(1, 3).Text)
+        Assert.Equal(Color.Red, Zelle(1, 3).ForeColor)
+        Assert.True(f.btnSetScan.Enabled)
+
+        Klick(f.btnSetScan)
+        Assert.Equal(Color.Black, Zelle(1, 3).ForeColor)
+        Assert.Equal(24, Zelle(1, 3).Font.Size)
+        Klick(f.btnShowKand)
+        Assert.Equal("369 8 7 124569 129 2459 12346 346 12346", Zeile(1))
+    End Sub
+
     ' Row 1 starts with a hidden group; its other cells hold none of the group's digits.
     <Theory>
     <InlineData("btnShowVTwin", "btnElimVTwKand", "125 12", "3456789", "12 12")>
