@@ -453,7 +453,7 @@ Partial Public Class Sudoko
         ' Here black_Buttons runs before the check, so the colours set in the If block are not
         ' reset afterwards.
         If show_allVQuads(False, 2) Then
-            btnElimVTwKand.ForeColor = Color.Red
+            btnShowVTwin.ForeColor = Color.Red
             btnElimVTwKand.Enabled = True
             btnElimVTwKand.ForeColor = Color.Orange
         End If
@@ -472,7 +472,7 @@ Partial Public Class Sudoko
         black_Kandidaten()
         black_Buttons()
         If show_allDQuads(False, 3) Then
-            btnElimDTrpKand.ForeColor = Color.Red
+            btnShowDTriple.ForeColor = Color.Red
             btnElimDTrpKand.Enabled = True
             btnElimDTrpKand.ForeColor = Color.Orange
         End If
@@ -491,7 +491,7 @@ Partial Public Class Sudoko
         black_Kandidaten()
         black_Buttons()
         If show_allVQuads(False, 3) Then
-            btnElimVTrpKand.ForeColor = Color.Red
+            btnShowVTriple.ForeColor = Color.Red
             btnElimVTrpKand.Enabled = True
             btnElimVTrpKand.ForeColor = Color.Orange
         End If
@@ -509,16 +509,16 @@ Partial Public Class Sudoko
         fill_Kandidaten()
         black_Kandidaten()
         black_Buttons()
-        If show_allVQuads(False, 4) Then
-            btnElimVTrpKand.ForeColor = Color.Red
-            btnElimVTrpKand.Enabled = True
-            btnElimVTrpKand.ForeColor = Color.Orange
+        If show_allDQuads(False, 4) Then
+            btnShowDQuad.ForeColor = Color.Red
+            btnElimDQdKand.Enabled = True
+            btnElimDQdKand.ForeColor = Color.Orange
         End If
     End Sub
     '_____________________________________________________________________________________________________________________
     Private Sub btnElimDQdKand_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnElimDQdKand.Click
 
-        show_allVQuads(True, 4)
+        show_allDQuads(True, 4)
         black_Kandidaten()
         black_Buttons()
     End Sub
@@ -529,7 +529,7 @@ Partial Public Class Sudoko
         black_Kandidaten()
         black_Buttons()
         If show_allVQuads(False, 4) Then
-            btnElimVQdKand.ForeColor = Color.Red
+            btnShowVQuad.ForeColor = Color.Red
             btnElimVQdKand.Enabled = True
             btnElimVQdKand.ForeColor = Color.Orange
         End If

@@ -173,7 +173,7 @@ Partial Public Class Sudoko
                         For spalte2 = startSpalte To startSpalte + 2
                             For zeile2 = startZeile To startZeile + 2
                                 If arrFeld(zeile2, spalte2).length <= anzahl And arrFeld(zeile2, spalte2).length > 1 Then
-                                    If Not (spalte = spalte2) And Not (zeile = zeile2) Then
+                                    If Not (spalte = spalte2 And zeile = zeile2) Then
                                         abweichend = Not check_SubMenge(kandidaten, arrFeld(zeile2, spalte2))
                                         If Not abweichend Then
                                             arrZaehl2(treffer) = zeile2

@@ -32,6 +32,30 @@ Public Class TechnikTests
         Assert.Equal("369 8 7 124569 129 2459 12346 346 12346", Zeile(1))
     End Sub
 
+    ' Row 1 starts with a naked group, the pair and the triple inside block 1, the quadruple
+    ' reaching into block 2; all other cells hold every digit.
+    <Theory>
+    <InlineData("btnShowDTwin", "btnElimDTwKand", "12 12", "3456789", "3456789")>
+    <InlineData("btnShowDTriple", "btnElimDTrpKand", "123 12 23", "456789", "456789")>
+    <InlineData("btnShowDQuad", "btnElimDQdKand", "1234 12 34 23", "56789", "123456789")>
+    Public Sub DirekteGruppe_WirdMarkiertUndBereinigt(show As String, elim As String, gruppe As String, rest As String, block As String)
+        Dim zellen = gruppe.Split(" "c)
+        For s = 1 To zellen.Length
+            Eingeben(1, s, zellen(s - 1))
+        Next
+
+        Klick(Knopf(show))
+        Assert.Equal(Color.Red, Zelle(1, 1).ForeColor)
+        Assert.Equal(Color.Orange, Zelle(1, 9).ForeColor)
+        Assert.Equal(Color.Red, Knopf(show).ForeColor)
+        Assert.True(Knopf(elim).Enabled)
+
+        Klick(Knopf(elim))
+        Assert.Equal(String.Join(" ", zellen.Concat(Enumerable.Repeat(rest, 9 - zellen.Length))), Zeile(1))
+        ' Block 1 outside row 1 loses the group's digits only where the group lies in the block.
+        Assert.Equal(String.Join(" ", Enumerable.Repeat(block, 3).Concat(Enumerable.Repeat("123456789", 6))), Zeile(2))
+    End Sub
+
     ' Row 1 starts with a hidden group; its other cells hold none of the group's digits.
     <Theory>
     <InlineData("btnShowVTwin", "btnElimVTwKand", "125 12", "3456789", "12 12")>
@@ -48,6 +72,7 @@ Public Class TechnikTests
             Assert.Equal(If(zellen(s - 1) = nachher(s - 1), Color.Red, Color.Orange), Zelle(1, s).ForeColor)
         Next
         Assert.Equal(Color.Black, Zelle(1, 9).ForeColor)
+        Assert.Equal(Color.Red, Knopf(show).ForeColor)
         Assert.True(Knopf(elim).Enabled)
 
         Klick(Knopf(elim))
