@@ -292,9 +292,9 @@ Partial Public Class Sudoko
                                 If Not delete Then
                                     arrTBox(zz, p).forecolor = Color.Orange
                                 Else
-                                    ' Only candidates marked orange by an earlier Show pass are
-                                    ' erased. In-block cells are red, so they survive this loop.
-                                    If arrTBox(zz, p).forecolor.Equals(Color.Orange) Then
+                                    ' Only candidates outside the block are erased, those the
+                                    ' marking pass colours orange. In-block cells prove the rule.
+                                    If p < block_Spalte Or p > block_Spalte + 2 Then
                                         erase_Kandidat(ya.ToString, arrFeld(zz, p), zz, p, arrTBox(zz, p))
                                     End If
                                 End If

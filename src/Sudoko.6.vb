@@ -3,8 +3,8 @@ Partial Public Class Sudoko
 
 #Region " --- Löschfunktionen --- "
     ''' <summary>
-    ''' Two-pass rule. With delete False it only colours cells; with delete True it erases
-    ''' candidates in orange cells. The marking pass must therefore run first on the same grid.
+    ''' Two-pass rule. With delete False it only colours cells; with delete True it erases the
+    ''' candidates the marking pass colours orange, those in the column outside the frame.
     ''' Returns True only if some digit matched; otherwise it keeps the default False.
     ''' </summary>
     Private Function show_BSauss(ByVal delete As Boolean) As Boolean
@@ -81,9 +81,9 @@ Partial Public Class Sudoko
                                 If delete = False Then
                                     arrTBox(aktSpalte, count2Col).forecolor = Color.Orange
                                 Else
-                                    ' Only cells the marking pass left orange are erased; a cell
-                                    ' coloured any other way keeps its candidate.
-                                    If arrTBox(aktSpalte, count2Col).forecolor.Equals(Color.Orange) Then
+                                    ' Only cells outside the frame are erased; the frame's own
+                                    ' cells keep their candidate.
+                                    If aktSpalte < minZeile Or aktSpalte > minZeile + 2 Then
                                         erase_Kandidat(z.ToString(), CStr(arrFeld(aktSpalte, count2Col)), aktSpalte, count2Col, arrTBox(aktSpalte, count2Col))
                                     End If
                                 End If
@@ -180,9 +180,9 @@ Partial Public Class Sudoko
                                             arrTBox(aktBereichRow, aktSpalte).forecolor = Color.Orange
                                         End If
                                     Else
-                                        ' Same two-pass rule as in show_BSauss: only orange cells
-                                        ' from the marking pass are erased.
-                                        If arrTBox(aktBereichRow, aktSpalte).forecolor.Equals(Color.Orange) Then
+                                        ' Same two-pass rule as in show_BSauss: only the box's other
+                                        ' rows, coloured orange by the marking pass, are erased.
+                                        If aktBereichRow <> aktZeile Then
                                             erase_Kandidat(z.ToString(), CStr(arrFeld(aktBereichRow, aktSpalte)), aktBereichRow, aktSpalte, arrTBox(aktBereichRow, aktSpalte))
                                         End If
                                     End If
@@ -268,7 +268,7 @@ Partial Public Class Sudoko
                                             arrTBox(aktZeile, aktBereichCol).forecolor = Color.Orange
                                         End If
                                     Else
-                                        If arrTBox(aktZeile, aktBereichCol).forecolor.Equals(Color.Orange) Then
+                                        If aktBereichCol <> aktSpalte Then
                                             erase_Kandidat(z.ToString(), CStr(arrFeld(aktZeile, aktBereichCol)), aktZeile, aktBereichCol, arrTBox(aktZeile, aktBereichCol))
                                         End If
                                     End If

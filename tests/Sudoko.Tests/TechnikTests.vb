@@ -32,6 +32,61 @@ Public Class TechnikTests
         Assert.Equal("369 8 7 124569 129 2459 12346 346 12346", Zeile(1))
     End Sub
 
+    ' Candidates after the sample, Kandidaten Anzeigen, Show and Bereinigen, row by row. Block>Zeile
+    ' keeps block 7's 8 in r9s1 and r9s3 and takes the 3 that block 8 rules out of row 9;
+    ' Block>Spalte keeps block 3's 8 in r3s7 and takes the 4 that block 6 rules out of column 7.
+    <Theory>
+    <InlineData("btnShowBZauss", "btnElimBZauss", 1, 3, 1, 4,
+        "369 8 13467 124569 129 2459 12346 346 12346/36 1346 2 14678 178 4 5 9 1346/5 1469 146 12469 129 3 12468 7 1246/" &
+        "3689 7 1368 589 4 59 369 2 369/29 259 5 3 279 6 479 1 8/4 2369 368 2789 2789 1 3679 5 3679/" &
+        "1 2345 345 249 6 8 23479 34 234579/7 2346 9 124 5 24 123468 3468 12346/268 2456 4568 1249 1239 7 12469 46 124569")>
+    <InlineData("btnShowBSauss", "btnElimBSauss", 4, 3, 1, 3,
+        "369 8 3467 1245679 1279 2459 1236 346 12346/36 1346 2 14678 178 4 5 9 1346/5 1469 46 124689 1289 3 1268 7 1246/" &
+        "3689 7 13568 589 4 59 369 2 369/29 259 5 3 279 6 479 1 8/4 2369 368 2789 2789 1 3679 5 3679/" &
+        "1 2345 345 249 6 8 2379 34 234579/7 2346 9 124 5 24 1236 3468 12346/2368 23456 34568 1249 1239 7 12369 3468 1234569")>
+    Public Sub BlockAusschluss_ImBeispiel(show As String, elim As String, rotZ As Integer, rotS As Integer, orangeZ As Integer, orangeS As Integer, bereinigt As String)
+        Klick(f.btnBeispiel)
+        Klick(f.btnShowKand)
+
+        Klick(Knopf(show))
+        Assert.Equal(Color.Red, Zelle(rotZ, rotS).ForeColor)
+        Assert.Equal(Color.Orange, Zelle(orangeZ, orangeS).ForeColor)
+        Assert.Equal(Color.Red, Knopf(show).ForeColor)
+        Assert.True(Knopf(elim).Enabled)
+
+        Klick(Knopf(elim))
+        Assert.Equal(bereinigt.Split("/"c), Enumerable.Range(1, 9).Select(AddressOf Zeile))
+    End Sub
+
+    ' In block 1 digit 1 lies only in the first line (row or column), digit 2 only in the
+    ' second: each pattern's own cells are the other's to clean, and the third line loses both.
+    <Theory>
+    <InlineData("btnShowZBauss", "btnElimZBauss", False)>
+    <InlineData("btnShowSBauss", "btnElimSBauss", True)>
+    Public Sub LinienAusschluss_BereinigtZweiMusterImBlock(show As String, elim As String, spalten As Boolean)
+        Dim feld = Function(linie As Integer, i As Integer) If(spalten, Zelle(i, linie), Zelle(linie, i))
+        For i = 4 To 9
+            For linie = 1 To 2
+                Dim text = If(linie = 1, "23456789", "13456789")
+                If spalten Then Eingeben(i, linie, text) Else Eingeben(linie, i, text)
+            Next
+        Next
+
+        Klick(Knopf(show))
+        Assert.Equal(Color.Red, feld(2, 1).ForeColor)
+        Assert.Equal(Color.Orange, feld(3, 1).ForeColor)
+        Assert.Equal(Color.Red, Knopf(show).ForeColor)
+        Assert.True(Knopf(elim).Enabled)
+
+        Klick(Knopf(elim))
+        For i = 1 To 3
+            Assert.Equal("13456789", feld(1, i).Text)
+            Assert.Equal("23456789", feld(2, i).Text)
+            Assert.Equal("3456789", feld(3, i).Text)
+            Assert.Equal("123456789", feld(3, i + 3).Text)
+        Next
+    End Sub
+
     ' Row 1 starts with a naked group, the pair and the triple inside block 1, the quadruple
     ' reaching into block 2; all other cells hold every digit.
     <Theory>
