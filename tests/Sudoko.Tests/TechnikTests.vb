@@ -1,6 +1,13 @@
 Public Class TechnikTests
     Inherits Bedienung
 
+    ' A Show button that finds something turns red and enables its Bereinigen button.
+    Private Sub Anzeigen(show As String, elim As String)
+        Klick(Knopf(show))
+        Assert.Equal(Color.Red, Knopf(show).ForeColor)
+        Assert.True(Knopf(elim).Enabled)
+    End Sub
+
     <Fact>
     Public Sub DirekteSperren_ZeigenDieLinienDerZifferUndXBlendetSieAus()
         Klick(f.btnBeispiel)
@@ -48,11 +55,9 @@ Public Class TechnikTests
         Klick(f.btnBeispiel)
         Klick(f.btnShowKand)
 
-        Klick(Knopf(show))
+        Anzeigen(show, elim)
         Assert.Equal(Color.Red, Zelle(rotZ, rotS).ForeColor)
         Assert.Equal(Color.Orange, Zelle(orangeZ, orangeS).ForeColor)
-        Assert.Equal(Color.Red, Knopf(show).ForeColor)
-        Assert.True(Knopf(elim).Enabled)
 
         Klick(Knopf(elim))
         Assert.Equal(bereinigt.Split("/"c), Enumerable.Range(1, 9).Select(AddressOf Zeile))
@@ -72,11 +77,9 @@ Public Class TechnikTests
             Next
         Next
 
-        Klick(Knopf(show))
+        Anzeigen(show, elim)
         Assert.Equal(Color.Red, feld(2, 1).ForeColor)
         Assert.Equal(Color.Orange, feld(3, 1).ForeColor)
-        Assert.Equal(Color.Red, Knopf(show).ForeColor)
-        Assert.True(Knopf(elim).Enabled)
 
         Klick(Knopf(elim))
         For i = 1 To 3
@@ -99,11 +102,9 @@ Public Class TechnikTests
             Eingeben(1, s, zellen(s - 1))
         Next
 
-        Klick(Knopf(show))
+        Anzeigen(show, elim)
         Assert.Equal(Color.Red, Zelle(1, 1).ForeColor)
         Assert.Equal(Color.Orange, Zelle(1, 9).ForeColor)
-        Assert.Equal(Color.Red, Knopf(show).ForeColor)
-        Assert.True(Knopf(elim).Enabled)
 
         Klick(Knopf(elim))
         Assert.Equal(String.Join(" ", zellen.Concat(Enumerable.Repeat(rest, 9 - zellen.Length))), Zeile(1))
@@ -122,13 +123,11 @@ Public Class TechnikTests
             Eingeben(1, s, If(s <= zellen.Length, zellen(s - 1), rest))
         Next
 
-        Klick(Knopf(show))
+        Anzeigen(show, elim)
         For s = 1 To zellen.Length
             Assert.Equal(If(zellen(s - 1) = nachher(s - 1), Color.Red, Color.Orange), Zelle(1, s).ForeColor)
         Next
         Assert.Equal(Color.Black, Zelle(1, 9).ForeColor)
-        Assert.Equal(Color.Red, Knopf(show).ForeColor)
-        Assert.True(Knopf(elim).Enabled)
 
         Klick(Knopf(elim))
         Assert.Equal(String.Join(" ", nachher.Concat(Enumerable.Repeat(rest, 9 - zellen.Length))), Zeile(1))
