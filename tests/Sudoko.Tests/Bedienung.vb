@@ -21,7 +21,8 @@ Public MustInherit Class Bedienung
         Application.DoEvents()
     End Sub
 
-    ' MsgBox is modal: the timer ticks inside its loop, notes the text and closes the box.
+    ' MsgBox is modal: the timer ticks inside its loop, notes the text (Mono's message box form
+    ' keeps it in msgbox_text) and closes the box.
     Private Sub MeldungSchliessen(sender As Object, e As EventArgs)
         For Each box As Form In Application.OpenForms.Cast(Of Form).ToList()
             If box IsNot f Then
@@ -58,11 +59,11 @@ Public MustInherit Class Bedienung
 
     ' Key down, character and key up, each offered to the control's pre-processing first as
     ' the message loop does.
-    Protected Sub Taste(ziel As Control, taste As Keys, zeichen As Char)
+    Protected Sub Taste(ziel As Control, code As Keys, zeichen As Char)
         Dim wndProc = GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance)
-        For Each m In {Message.Create(ziel.Handle, &H100, New IntPtr(taste), IntPtr.Zero),
+        For Each m In {Message.Create(ziel.Handle, &H100, New IntPtr(code), IntPtr.Zero),
                        Message.Create(ziel.Handle, &H102, New IntPtr(AscW(zeichen)), IntPtr.Zero),
-                       Message.Create(ziel.Handle, &H101, New IntPtr(taste), IntPtr.Zero)}
+                       Message.Create(ziel.Handle, &H101, New IntPtr(code), IntPtr.Zero)}
             If ziel.PreProcessControlMessage(m) <> PreProcessControlState.MessageProcessed Then
                 wndProc.Invoke(ziel, New Object() {m})
             End If
