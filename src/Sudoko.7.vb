@@ -244,6 +244,7 @@ Partial Public Class Sudoko
 
         Dim einheit, maske, ziffer, i, treffer As Integer
         Dim ziffern, andere, gruppe As String                ' Ziffern der Gruppe, alle übrigen, Kandidaten der Felder
+        Dim kandidaten As String                             ' Relais für den Kandidatenstring
         Dim abweichend, markiert As Boolean                  ' markiert: Rückgabewert
         Dim arrZeile As Array = Array.CreateInstance(GetType(Integer), 9)
         Dim arrSpalte As Array = Array.CreateInstance(GetType(Integer), 9)
@@ -272,11 +273,12 @@ Partial Public Class Sudoko
                     ' offene Felder, in denen eine Ziffer der Menge Kandidat ist
                     treffer = 0 : gruppe = "" : abweichend = False
                     For i = 0 To 8
-                        arrGruppe(i) = arrFeld(arrZeile(i), arrSpalte(i)).length > 1 AndAlso check_SchnittMenge(arrFeld(arrZeile(i), arrSpalte(i)), ziffern)
+                        kandidaten = arrFeld(arrZeile(i), arrSpalte(i))
+                        arrGruppe(i) = kandidaten.Length > 1 AndAlso check_SchnittMenge(kandidaten, ziffern)
                         If arrGruppe(i) Then
                             treffer += 1
-                            gruppe &= arrFeld(arrZeile(i), arrSpalte(i))
-                            If Not check_SubMenge(ziffern, arrFeld(arrZeile(i), arrSpalte(i))) Then abweichend = True
+                            gruppe &= kandidaten
+                            If Not check_SubMenge(ziffern, kandidaten) Then abweichend = True
                         End If
                     Next
 
@@ -285,9 +287,10 @@ Partial Public Class Sudoko
                     If treffer = anzahl And check_SubMenge(gruppe, ziffern) And abweichend Then
                         For i = 0 To 8
                             If arrGruppe(i) Then
+                                kandidaten = arrFeld(arrZeile(i), arrSpalte(i))
                                 If delete Then
-                                    erase_Kandidat(andere, arrFeld(arrZeile(i), arrSpalte(i)), arrZeile(i), arrSpalte(i), arrTBox(arrZeile(i), arrSpalte(i)))
-                                ElseIf check_SubMenge(ziffern, arrFeld(arrZeile(i), arrSpalte(i))) Then
+                                    erase_Kandidat(andere, kandidaten, arrZeile(i), arrSpalte(i), arrTBox(arrZeile(i), arrSpalte(i)))
+                                ElseIf check_SubMenge(ziffern, kandidaten) Then
                                     arrTBox(arrZeile(i), arrSpalte(i)).forecolor = Color.Red
                                 Else
                                     arrTBox(arrZeile(i), arrSpalte(i)).forecolor = Color.Orange
