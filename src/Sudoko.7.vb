@@ -275,6 +275,8 @@ Partial Public Class Sudoko
                     For i = 0 To 8
                         kandidaten = arrFeld(arrZeile(i), arrSpalte(i))
                         arrGruppe(i) = kandidaten.Length > 1 AndAlso check_SchnittMenge(kandidaten, ziffern)
+                        ' Ein Feld mit einem Zeichen ist gesetzt: steht dort eine Ziffer der Menge, ist sie keine Gruppe
+                        If kandidaten.Length = 1 AndAlso check_SchnittMenge(kandidaten, ziffern) Then treffer = 9
                         If arrGruppe(i) Then
                             treffer += 1
                             gruppe &= kandidaten

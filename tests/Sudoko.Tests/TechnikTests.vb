@@ -153,4 +153,22 @@ Public Class TechnikTests
         Assert.Equal("12", Zelle(4, 4).Text)
         Assert.Equal("3456789", Zelle(5, 5).Text)
     End Sub
+
+    ' After Kandidaten Anzeigen r2s6 holds only 4 and r5s3 only 5: digits that stand placed make
+    ' no hidden pair in their row, column or block, so only the six cells below change.
+    <Fact>
+    Public Sub VersteckteZwillinge_ImBeispiel_ÜbergehenGesetzteZiffern()
+        Klick(f.btnBeispiel)
+        Klick(f.btnShowKand)
+        Dim felder = Function() Enumerable.Range(0, 81).Select(Function(i) Zelle(i \ 9 + 1, i Mod 9 + 1).Text).ToArray()
+        Dim erwartet = felder()
+        For Each änderung In {"1 6 59", "2 4 78", "2 5 78", "5 2 29", "5 5 7", "5 7 47"}
+            Dim teil = änderung.Split(" "c)
+            erwartet((CInt(teil(0)) - 1) * 9 + CInt(teil(1)) - 1) = teil(2)
+        Next
+
+        Anzeigen("btnShowVTwin", "btnElimVTwKand")
+        Klick(f.btnElimVTwKand)
+        Assert.Equal(erwartet, felder())
+    End Sub
 End Class
