@@ -244,6 +244,9 @@ Partial Public Class Sudoko
                 ' Index 0 is never used, so only slots 1 to 9 are cleared.
                 Array.Clear(arrZeile, 1, 9)
                 Array.Clear(arrZeile, 1, 9)
+                ' A digit with no cell in the block leaves zz on the block's top row, whose count 0
+                ' rules the block out below.
+                zz = block_Zeile
 
                 For q = block_Zeile To block_Zeile + 2
                     For p = block_Spalte To block_Spalte + 2

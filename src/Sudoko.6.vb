@@ -30,6 +30,7 @@ Partial Public Class Sudoko
                 ' so only slots 1..9 are reset per digit.
                 Array.Clear(arrCount1, 1, 9)
                 Array.Clear(arrCount2, 1, 9)
+                count2Col = minSpalte
                 ''count possible cands
                 For aktSpalte = minZeile To minZeile + 2
                     For s = minSpalte To minSpalte + 2               'count cands in 3x3 frame
@@ -47,7 +48,7 @@ Partial Public Class Sudoko
                 ''search single cand in arrCount2
                 For s = minSpalte To minSpalte + 2 'check a double-cand in 3x3-row
                     ' A zero count here means z was not found in the frame on this pass, and
-                    ' count2Col still holds a column from an earlier pass.
+                    ' count2Col is still the frame's first column.
                     If s = count2Col And arrCount2(s) = 0 Then
                         fuellen = True
                     ElseIf s <> count2Col And arrCount2(s) > 0 Then

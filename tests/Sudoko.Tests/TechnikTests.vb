@@ -112,6 +112,21 @@ Public Class TechnikTests
         Assert.Equal(String.Join(" ", Enumerable.Repeat(block, 3).Concat(Enumerable.Repeat("123456789", 6))), Zeile(2))
     End Sub
 
+    ' The cells given as row and column digits hold the text, all other cells every digit. A digit
+    ' missing from a block is no find: the Show button stays black.
+    <Theory>
+    <InlineData("btnShowBZauss", "btnElimBZauss", "23456789", "41 42 43 51 52 53 61 62 63")>
+    <InlineData("btnShowBSauss", "btnElimBSauss", "23456789", "41 42 43 51 52 53 61 62 63")>
+    Public Sub KeinFund_LässtDenKnopfSchwarz(show As String, elim As String, text As String, felder As String)
+        For Each feld In felder.Split(" "c)
+            Eingeben(CInt(feld.Substring(0, 1)), CInt(feld.Substring(1)), text)
+        Next
+
+        Klick(Knopf(show))
+        Assert.Equal(Color.Black, Knopf(show).ForeColor)
+        Assert.False(Knopf(elim).Enabled)
+    End Sub
+
     ' Row 1 starts with a hidden group; its other cells hold none of the group's digits.
     <Theory>
     <InlineData("btnShowVTwin", "btnElimVTwKand", "125 12", "3456789", "12 12")>
