@@ -21,9 +21,10 @@ Partial Public Class Sudoko
         Dim arrBool As Array = Array.CreateInstance(GetType(Boolean), arrMin, arrMin)
         Dim arrBool2 As Array = Array.CreateInstance(GetType(Boolean), arrMin, arrMin)
         Dim arrBool3 As Array = Array.CreateInstance(GetType(Boolean), arrMin, arrMin, arrMin)
-        Dim arrZaehl2 As Array = Array.CreateInstance(GetType(Integer), anzahl)
-        Dim arrZaehl4 As Array = Array.CreateInstance(GetType(Integer), anzahl)
-        Dim arrZaehl6 As Array = Array.CreateInstance(GetType(Integer), anzahl)
+        ' Room for a whole unit: more matching cells than anzahl fit too, and make no group.
+        Dim arrZaehl2 As Array = Array.CreateInstance(GetType(Integer), arrMin)
+        Dim arrZaehl4 As Array = Array.CreateInstance(GetType(Integer), arrMin)
+        Dim arrZaehl6 As Array = Array.CreateInstance(GetType(Integer), arrMin)
         Dim kandidaten As String                             ' Relais für den Kandidatenstring
 
         ' Überprüfe alle Y-Kanten

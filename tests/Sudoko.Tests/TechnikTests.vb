@@ -113,10 +113,13 @@ Public Class TechnikTests
     End Sub
 
     ' The cells given as row and column digits hold the text, all other cells every digit. A digit
-    ' missing from a block is no find: the Show button stays black.
+    ' missing from a block, or more matching cells than digits, is no find: Show stays black.
     <Theory>
     <InlineData("btnShowBZauss", "btnElimBZauss", "23456789", "41 42 43 51 52 53 61 62 63")>
     <InlineData("btnShowBSauss", "btnElimBSauss", "23456789", "41 42 43 51 52 53 61 62 63")>
+    <InlineData("btnShowDTwin", "btnElimDTwKand", "12", "11 12 13")>
+    <InlineData("btnShowDTwin", "btnElimDTwKand", "12", "11 21 31")>
+    <InlineData("btnShowDTwin", "btnElimDTwKand", "12", "11 22 33")>
     Public Sub KeinFund_LässtDenKnopfSchwarz(show As String, elim As String, text As String, felder As String)
         For Each feld In felder.Split(" "c)
             Eingeben(CInt(feld.Substring(0, 1)), CInt(feld.Substring(1)), text)
