@@ -29,13 +29,11 @@ Partial Public Class Sudoko
 
         ' Überprüfe alle Y-Kanten
         For zeile = 1 To 9
-            ' Reset only once per row, not per seed cell. After one group in the row affects a
-            ' cell, later groups in the same row are also marked red.
-            delete_lock = False
             For spalte = 1 To 9
-                ' Each cell with exactly anzahl candidates starts a fresh group. Index 0 of
-                ' arrZaehl4 is that seed cell.
+                ' Each cell with exactly anzahl candidates starts a fresh group, marked red only if
+                ' it affects a cell itself. Index 0 of arrZaehl4 is that seed cell.
                 treffer = 0
+                delete_lock = False
                 If arrFeld(zeile, spalte).length = anzahl Then arrZaehl4(treffer) = spalte : treffer = 1 : kandidaten = arrFeld(zeile, spalte)
                 If treffer = 1 Then
                     For spalte2 = 1 To 9
@@ -97,10 +95,9 @@ Partial Public Class Sudoko
 
         ' Überprüfe alle X-Kanten
         For spalte = 1 To 9
-            ' Reset once per column, with the same carry-over to later groups as in the rows.
-            delete_lock = False
             For zeile = 1 To 9
                 treffer = 0
+                delete_lock = False
                 ' arrZaehl2 holds the group's row numbers here. Index 0 is the seed cell.
                 If arrFeld(zeile, spalte).length = anzahl Then arrZaehl2(treffer) = zeile : treffer = 1 : kandidaten = arrFeld(zeile, spalte)
                 If treffer = 1 Then
@@ -152,8 +149,6 @@ Partial Public Class Sudoko
 
         ' Überprüfe alle Quadrate
         For quadrat = 1 To 9
-            ' Reset once per box, with the same carry-over to later groups as in the rows.
-            delete_lock = False
             ' Box 1 to 3 start in row 1, box 4 to 6 in row 4, box 7 to 9 in row 7. For
             ' example, quadrat 5 gives Int(4 / 3) * 3 + 1 = 4.
             startZeile = Int((quadrat - 1) / 3) * 3 + 1
@@ -161,6 +156,7 @@ Partial Public Class Sudoko
             For zeile = startZeile To startZeile + 2
                 For spalte = startSpalte To startSpalte + 2
                     treffer = 0
+                    delete_lock = False
                     If arrFeld(zeile, spalte).length = anzahl Then
                         ' Box groups store a row in arrZaehl2 and a column in arrZaehl4 at the
                         ' same index. Both are compared as a pair further down.

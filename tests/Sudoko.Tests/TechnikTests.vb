@@ -130,6 +130,20 @@ Public Class TechnikTests
         Assert.False(Knopf(elim).Enabled)
     End Sub
 
+    ' Row 1 holds the pair 12, which takes 1 and 2 from the row, and the pair 34 across two
+    ' blocks, which takes nothing: only the first is marked red.
+    <Fact>
+    Public Sub DirekterZwilling_OhneWirkungBleibtSchwarz()
+        For Each s In {1, 2, 3, 4, 5, 6, 7, 8, 9}
+            Eingeben(1, s, If(s <= 2, "12", If(s <= 4, "34", "1256789")))
+        Next
+
+        Anzeigen("btnShowDTwin", "btnElimDTwKand")
+        Assert.Equal(Color.Red, Zelle(1, 1).ForeColor)
+        Assert.Equal(Color.Orange, Zelle(1, 5).ForeColor)
+        Assert.Equal(Color.Black, Zelle(1, 3).ForeColor)
+    End Sub
+
     ' Row 1 starts with a hidden group; its other cells hold none of the group's digits.
     <Theory>
     <InlineData("btnShowVTwin", "btnElimVTwKand", "125 12", "3456789", "12 12")>
