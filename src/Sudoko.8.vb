@@ -37,9 +37,9 @@ Partial Public Class Sudoko
             bl_spalte = CInt(Microsoft.VisualBasic.Int((Tw1S - 1) / 3) * 3 + 1)
             For i As Integer = bl_zeile To bl_zeile + 2
                 For k As Integer = bl_spalte To bl_spalte + 2
-                    ' Only cells outside both twins' rows and columns trigger the block call, and
-                    ' each such call covers the whole block.
-                    If i <> Tw1Z And i <> Tw2Z And k <> Tw1S And k <> Tw2S Then
+                    ' Any open cell of the block but the twins triggers the block call, and each
+                    ' such call covers the whole block.
+                    If Not (i = Tw1Z And k = Tw1S) And Not (i = Tw2Z And k = Tw2S) Then
                         If arrFeld(i, k).length > 1 Then
                             'Kandidaten aus Block freigeben, soweit nicht Probekandidat
                             blend_Ok = orange_Kandidaten(delete, Twin, Tw1Z, Tw1S, bl_zeile, bl_spalte)
