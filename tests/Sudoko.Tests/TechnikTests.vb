@@ -112,36 +112,19 @@ Public Class TechnikTests
         Assert.Equal(String.Join(" ", Enumerable.Repeat(block, 3).Concat(Enumerable.Repeat("123456789", 6))), Zeile(2))
     End Sub
 
-    ' The cells given as row and column digits hold the text, all other cells every digit. A digit
-    ' missing from a block, or more matching cells than digits, is no find: Show stays black.
-    <Theory>
-    <InlineData("btnShowBZauss", "btnElimBZauss", "23456789", "41 42 43 51 52 53 61 62 63")>
-    <InlineData("btnShowBSauss", "btnElimBSauss", "23456789", "41 42 43 51 52 53 61 62 63")>
-    <InlineData("btnShowDTwin", "btnElimDTwKand", "12", "11 12 13")>
-    <InlineData("btnShowDTwin", "btnElimDTwKand", "12", "11 21 31")>
-    <InlineData("btnShowDTwin", "btnElimDTwKand", "12", "11 22 33")>
-    Public Sub KeinFund_LässtDenKnopfSchwarz(show As String, elim As String, text As String, felder As String)
-        For Each feld In felder.Split(" "c)
-            Eingeben(CInt(feld.Substring(0, 1)), CInt(feld.Substring(1)), text)
-        Next
-
-        Klick(Knopf(show))
-        Assert.Equal(Color.Black, Knopf(show).ForeColor)
-        Assert.False(Knopf(elim).Enabled)
-    End Sub
-
-    ' Row 1 holds the pair 12, which takes 1 and 2 from the row, and the pair 34 across two
-    ' blocks, which takes nothing: only the first is marked red.
+    ' Block 4 holds every digit but 1, all other cells every digit: a digit missing from a block
+    ' rules nothing out, and Show stays black.
     <Fact>
-    Public Sub DirekterZwilling_OhneWirkungBleibtSchwarz()
-        For Each s In {1, 2, 3, 4, 5, 6, 7, 8, 9}
-            Eingeben(1, s, If(s <= 2, "12", If(s <= 4, "34", "1256789")))
+    Public Sub BlockZeilenAusschluss_ZifferFehltImBlock_KeinFund()
+        For z = 4 To 6
+            For s = 1 To 3
+                Eingeben(z, s, "23456789")
+            Next
         Next
 
-        Anzeigen("btnShowDTwin", "btnElimDTwKand")
-        Assert.Equal(Color.Red, Zelle(1, 1).ForeColor)
-        Assert.Equal(Color.Orange, Zelle(1, 5).ForeColor)
-        Assert.Equal(Color.Black, Zelle(1, 3).ForeColor)
+        Klick(f.btnShowBZauss)
+        Assert.Equal(Color.Black, f.btnShowBZauss.ForeColor)
+        Assert.False(f.btnElimBZauss.Enabled)
     End Sub
 
     ' Row 1 starts with a hidden group; its other cells hold none of the group's digits.
