@@ -63,6 +63,21 @@ Public Class TechnikTests
         Assert.Equal(bereinigt.Split("/"c), Enumerable.Range(1, 9).Select(AddressOf Zeile))
     End Sub
 
+    ' Block 4 holds every digit but 1, all other cells every digit: a digit missing from a block
+    ' rules nothing out, and Show stays black.
+    <Fact>
+    Public Sub BlockZeilenAusschluss_ZifferFehltImBlock_KeinFund()
+        For z = 4 To 6
+            For s = 1 To 3
+                Eingeben(z, s, "23456789")
+            Next
+        Next
+
+        Klick(f.btnShowBZauss)
+        Assert.Equal(Color.Black, f.btnShowBZauss.ForeColor)
+        Assert.False(f.btnElimBZauss.Enabled)
+    End Sub
+
     ' In block 1 digit 1 lies only in the first line (row or column), digit 2 only in the
     ' second: each pattern's own cells are the other's to clean, and the third line loses both.
     <Theory>
@@ -110,21 +125,6 @@ Public Class TechnikTests
         Assert.Equal(String.Join(" ", zellen.Concat(Enumerable.Repeat(rest, 9 - zellen.Length))), Zeile(1))
         ' Block 1 outside row 1 loses the group's digits only where the group lies in the block.
         Assert.Equal(String.Join(" ", Enumerable.Repeat(block, 3).Concat(Enumerable.Repeat("123456789", 6))), Zeile(2))
-    End Sub
-
-    ' Block 4 holds every digit but 1, all other cells every digit: a digit missing from a block
-    ' rules nothing out, and Show stays black.
-    <Fact>
-    Public Sub BlockZeilenAusschluss_ZifferFehltImBlock_KeinFund()
-        For z = 4 To 6
-            For s = 1 To 3
-                Eingeben(z, s, "23456789")
-            Next
-        Next
-
-        Klick(f.btnShowBZauss)
-        Assert.Equal(Color.Black, f.btnShowBZauss.ForeColor)
-        Assert.False(f.btnElimBZauss.Enabled)
     End Sub
 
     ' Row 1 starts with a hidden group; its other cells hold none of the group's digits.
