@@ -1,4 +1,0 @@
-Partial Public Class Sudoko
-    Inherits System.Windows.Forms.Form
-
-End Class
