@@ -226,8 +226,8 @@ Partial Public Class Sudoko
     ''' </summary>
     Private Sub SudokoForm_Loaded(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        Tooltips()
-        CreateTBox()
+        tooltips()
+        createTBox()
         createScanLinie()
         init()
 
