@@ -15,7 +15,7 @@ Partial Public Class Sudoko
         Dim Count1 As Integer
         Dim count2Row As Integer 'Markiert Zeile, in der Ziffer steht (aktuell keine Verwendung)
         Dim count2Col As Integer 'Markiert Spalte, in der Ziffer zuletzt gefunden wurde
-        Dim maxCol, minZeile, minSpalte As Integer
+        Dim minZeile, minSpalte As Integer
         Dim aktSpalte, aktZeile, z, s As Integer
         Dim fuellen As Boolean
         Dim change, marked As Integer
@@ -115,13 +115,10 @@ Partial Public Class Sudoko
     ''' </summary>
     Private Function show_ZBauss(ByVal delete As Boolean) As Boolean
         'Vergleicht gleiche Zeile, aber in anderem 3x3-Bereich
-        Dim arrRowCount1 As Array = Array.CreateInstance(GetType(Int32), 10) 'Zählt vorhandene Ziffern in Behandlungszeile
-        Dim arrRowCount2 As Array = Array.CreateInstance(GetType(Int32), 10)
         Dim arrCountStart As Array = Array.CreateInstance(GetType(Int32), 4) 'Markiert die Bereiche, in denen die Ziffer steht
         Dim marked As Integer, aktBereichRow As Integer, aktBereichCol As Integer
-        Dim aktSpalte, aktZeile, z, aktZeilePartner As Integer
+        Dim aktSpalte, aktZeile, z As Integer
         Dim valid, delBereich As Boolean
-        Dim mCount As Integer
 
         For aktZeile = 1 To 9 'behandle einer Zeile
             For z = 1 To 9 'für jede Ziffer
@@ -206,13 +203,10 @@ Partial Public Class Sudoko
     ''' </summary>
     Private Function show_SBauss(ByVal delete As Boolean) As Boolean
         'Vergleicht gleiche 3x3-Bereiche, aber in anderer Spalte
-        Dim arrRowCount1 As Array = Array.CreateInstance(GetType(Int32), 10) 'Zählt vorhandene Ziffern in Behandlungszeile
-        Dim arrRowCount2 As Array = Array.CreateInstance(GetType(Int32), 10)
         Dim arrCountStart As Array = Array.CreateInstance(GetType(Int32), 4) 'Markiert die Bereiche, in denen die Ziffer steht
         Dim marked As Integer, aktBereichRow As Integer, aktBereichCol As Integer
-        Dim aktSpalte, aktZeile, z, aktZeilePartner As Integer
+        Dim aktSpalte, aktZeile, z As Integer
         Dim valid, delBereich As Boolean
-        Dim mCount As Integer
 
 
         For aktSpalte = 1 To 9 'behandle einer Spalte

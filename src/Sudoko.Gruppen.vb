@@ -17,14 +17,9 @@ Partial Public Class Sudoko
         Dim i, k, spalte, spalte2 As Integer
         Dim zeile, zeile2 As Integer
         Const arrMin As Integer = 10
-        Dim arrZaehl As Array = Array.CreateInstance(GetType(Integer), arrMin)
-        Dim arrBool As Array = Array.CreateInstance(GetType(Boolean), arrMin, arrMin)
-        Dim arrBool2 As Array = Array.CreateInstance(GetType(Boolean), arrMin, arrMin)
-        Dim arrBool3 As Array = Array.CreateInstance(GetType(Boolean), arrMin, arrMin, arrMin)
         ' Room for a whole unit: more matching cells than anzahl fit too, and make no group.
         Dim arrZaehl2 As Array = Array.CreateInstance(GetType(Integer), arrMin)
         Dim arrZaehl4 As Array = Array.CreateInstance(GetType(Integer), arrMin)
-        Dim arrZaehl6 As Array = Array.CreateInstance(GetType(Integer), arrMin)
         Dim kandidaten As String                             ' Relais für den Kandidatenstring
 
         ' Überprüfe alle Y-Kanten

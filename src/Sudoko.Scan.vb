@@ -24,8 +24,6 @@ Partial Public Class Sudoko
                                         ByVal Tw2Z As Integer, ByVal Tw2S As Integer)
 
         '---- Variablen -----------
-        Dim zeile As Integer
-        Dim spalte As Integer
         Dim bl_zeile As Integer
         Dim bl_spalte As Integer
         Dim blend_Ok As Boolean    'Kandidat war in Feld vorhanden
@@ -209,7 +207,6 @@ Partial Public Class Sudoko
     Private Sub showScanLines(ByVal ziffer As String)
 
         '---- Deklarationen ---------------------
-        Dim k, h As Integer
         Dim bl_zeile As Integer
         Dim bl_spalte As Integer
         Dim ziffer_ok As Boolean
@@ -339,7 +336,6 @@ Partial Public Class Sudoko
     Private Sub showScanZiffer(ByVal ziffer As String)
 
         '---- Deklarationen ---------------------
-        Dim k, h As Integer
         Dim bl_zeile As Integer
         Dim bl_spalte As Integer
         Dim ziffer_ok As Boolean
