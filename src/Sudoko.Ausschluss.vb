@@ -85,7 +85,7 @@ Partial Public Class Sudoko
                                     ' Only cells outside the frame are erased; the frame's own
                                     ' cells keep their candidate.
                                     If aktSpalte < minZeile Or aktSpalte > minZeile + 2 Then
-                                        erase_Kandidat(z.ToString(), CStr(arrFeld(aktSpalte, count2Col)), aktSpalte, count2Col, arrTBox(aktSpalte, count2Col))
+                                        erase_Kandidat(z.ToString(), arrFeld(aktSpalte, count2Col), aktSpalte, count2Col, arrTBox(aktSpalte, count2Col))
                                     End If
                                 End If
                             End If
@@ -181,7 +181,7 @@ Partial Public Class Sudoko
                                         ' Same two-pass rule as in show_BSauss: only the box's other
                                         ' rows, coloured orange by the marking pass, are erased.
                                         If aktBereichRow <> aktZeile Then
-                                            erase_Kandidat(z.ToString(), CStr(arrFeld(aktBereichRow, aktSpalte)), aktBereichRow, aktSpalte, arrTBox(aktBereichRow, aktSpalte))
+                                            erase_Kandidat(z.ToString(), arrFeld(aktBereichRow, aktSpalte), aktBereichRow, aktSpalte, arrTBox(aktBereichRow, aktSpalte))
                                         End If
                                     End If
                                 End If
@@ -264,7 +264,7 @@ Partial Public Class Sudoko
                                         End If
                                     Else
                                         If aktBereichCol <> aktSpalte Then
-                                            erase_Kandidat(z.ToString(), CStr(arrFeld(aktZeile, aktBereichCol)), aktZeile, aktBereichCol, arrTBox(aktZeile, aktBereichCol))
+                                            erase_Kandidat(z.ToString(), arrFeld(aktZeile, aktBereichCol), aktZeile, aktBereichCol, arrTBox(aktZeile, aktBereichCol))
                                         End If
                                     End If
                                 End If

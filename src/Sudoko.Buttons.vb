@@ -550,22 +550,19 @@ Partial Public Class Sudoko
         LLwiki.Links(LLwiki.Links.IndexOf(e.Link)).Visited = True
         ' LinkData must carry the address as a string. Process.Start hands it to the shell, which
         ' opens it in the default program for that address.
-        Dim address As String = CType(e.Link.LinkData, String)
-        System.Diagnostics.Process.Start(address)
+        System.Diagnostics.Process.Start(CType(e.Link.LinkData, String))
     End Sub
 
     Private Sub LLbleTro_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LLbleTro.LinkClicked
         ' er muss wissen, wohin zu verzweigen ist!
         LLbleTro.Links(LLbleTro.Links.IndexOf(e.Link)).Visited = True
-        Dim address As String = CType(e.Link.LinkData, String)
-        System.Diagnostics.Process.Start(address)
+        System.Diagnostics.Process.Start(CType(e.Link.LinkData, String))
     End Sub
 
     Private Sub LLahr_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LLahr.LinkClicked
         ' er muss wissen, wohin zu verzweigen ist!
         LLahr.Links(LLahr.Links.IndexOf(e.Link)).Visited = True
-        Dim address As String = CType(e.Link.LinkData, String)
-        System.Diagnostics.Process.Start(address)
+        System.Diagnostics.Process.Start(CType(e.Link.LinkData, String))
     End Sub
 
 #End Region

@@ -31,8 +31,8 @@ Partial Public Class Sudoko
         'liegen Doubles in einen Block, dann gilt alle anderen Blockfelder freigeben
         If calc_Block(Tw1Z, Tw1S) = calc_Block(Tw2Z, Tw2S) Then
             ' Top-left cell of the block: row 5 gives Int(4 / 3) * 3 + 1 = 4.
-            bl_zeile = CInt(Microsoft.VisualBasic.Int((Tw1Z - 1) / 3) * 3 + 1)
-            bl_spalte = CInt(Microsoft.VisualBasic.Int((Tw1S - 1) / 3) * 3 + 1)
+            bl_zeile = Int((Tw1Z - 1) / 3) * 3 + 1
+            bl_spalte = Int((Tw1S - 1) / 3) * 3 + 1
             For i As Integer = bl_zeile To bl_zeile + 2
                 For k As Integer = bl_spalte To bl_spalte + 2
                     ' Any open cell of the block but the twins triggers the block call, and each
@@ -142,7 +142,7 @@ Partial Public Class Sudoko
                     ' single character, which is a placed digit. Empty cells are skipped too,
                     ' since their length is 0.
                     If arrFeld(i, k) <> twin And (arrFeld(i, k).length > 1) Then
-                        If check_SchnittMenge(CStr(arrFeld(i, k)), twin) Then
+                        If check_SchnittMenge(arrFeld(i, k), twin) Then
 
                             ' Only the highlight path sets result, so the function returns True
                             ' only when delete is False and at least one cell was coloured orange.
@@ -150,7 +150,7 @@ Partial Public Class Sudoko
                                 ' In delete mode the twin and the cell's current candidates are
                                 ' passed on, so erase_Kandidat removes the clash instead of only
                                 ' colouring it.
-                                erase_Kandidat(twin, CStr(arrFeld(i, k)), i, k, CType(arrTBox(i, k), TextBox))
+                                erase_Kandidat(twin, arrFeld(i, k), i, k, arrTBox(i, k))
                             Else
                                 arrTBox(i, k).forecolor = Color.Orange
                                 result = True
@@ -165,9 +165,9 @@ Partial Public Class Sudoko
 
             For k = 1 To 9
                 If arrFeld(zeile, k) <> twin And (arrFeld(zeile, k).length > 1) Then
-                    If check_SchnittMenge(CStr(arrFeld(zeile, k)), twin) Then
+                    If check_SchnittMenge(arrFeld(zeile, k), twin) Then
                         If delete Then
-                            erase_Kandidat(twin, CStr(arrFeld(zeile, k)), zeile, k, CType(arrTBox(zeile, k), TextBox))
+                            erase_Kandidat(twin, arrFeld(zeile, k), zeile, k, arrTBox(zeile, k))
                         Else
                             arrTBox(zeile, k).forecolor = Color.Orange
                             result = True
@@ -181,9 +181,9 @@ Partial Public Class Sudoko
 
             For i = 1 To 9
                 If arrFeld(i, spalte) <> twin And (arrFeld(i, spalte).length > 1) Then
-                    If check_SchnittMenge(CStr(arrFeld(i, spalte)), twin) Then
+                    If check_SchnittMenge(arrFeld(i, spalte), twin) Then
                         If delete Then
-                            erase_Kandidat(twin, CStr(arrFeld(i, spalte)), i, spalte, CType(arrTBox(i, spalte), TextBox))
+                            erase_Kandidat(twin, arrFeld(i, spalte), i, spalte, arrTBox(i, spalte))
                         Else
                             arrTBox(i, spalte).forecolor = Color.Orange
                             result = True
@@ -264,7 +264,7 @@ Partial Public Class Sudoko
 
             'bool Ziffer_Ok setzen, je nachdem ob Ziffer in Randreihe vorhanden ist
             ' (oder bereits ausgeschlossen)
-            bl_zeile = CInt(Microsoft.VisualBasic.Int((aussenR - 1) / 3) * 3 + 1)
+            bl_zeile = Int((aussenR - 1) / 3) * 3 + 1
             bl_spalte = ((aussenR - 1) Mod 3) * 3 + 1
 
             'alle Felder in einer Blockreihe durchgehen
@@ -311,7 +311,7 @@ Partial Public Class Sudoko
 
                 'checken, ob es schließlich genau ein Feld gibt und das kein anderer Scan
                 'dafür angezeigt wird (siehe auch oben)
-                If ziffer_count = 1 And find_Ziffer(ziffer.ToString, ziffer_zeile, ziffer_spalte) = 1 Then
+                If ziffer_count = 1 And find_Ziffer(ziffer, ziffer_zeile, ziffer_spalte) = 1 Then
                     ' A cell is only offered when it is the single free cell here and find_Ziffer
                     ' also returns 1 for it.
                     btnFillScan.Enabled = True
@@ -387,7 +387,7 @@ Partial Public Class Sudoko
 
             'bool Ziffer_Ok setzen, je nachdem ob Ziffer in Randreihe vorhanden ist
             ' (oder bereits ausgeschlossen)
-            bl_zeile = CInt(Microsoft.VisualBasic.Int((aussenR - 1) / 3) * 3 + 1)
+            bl_zeile = Int((aussenR - 1) / 3) * 3 + 1
             bl_spalte = ((aussenR - 1) Mod 3) * 3 + 1
 
             'alle Felder in einer Blockreihe durchgehen
@@ -430,9 +430,9 @@ Partial Public Class Sudoko
                 'die Ziffer in Frage kommt, dann diese rot markieren und sofern es keine
                 'Möglichkeit 3 aus einem Block heraus gibt, ziehen
                 If ziffer_zeile = 0 Or ziffer_spalte = 0 Then Continue For
-                If ziffer_count = 1 And find_Ziffer(ziffer.ToString, ziffer_zeile, ziffer_spalte) = 1 Then
+                If ziffer_count = 1 And find_Ziffer(ziffer, ziffer_zeile, ziffer_spalte) = 1 Then
                     'die ziffer soll als Solution-Ziffer eingetragen werden
-                    red_TBox(ziffer.ToString, ziffer_zeile, ziffer_spalte)
+                    red_TBox(ziffer, ziffer_zeile, ziffer_spalte)
                     ' The red fore colour flags the button alongside the red cell. eraseScanZiffer
                     ' does not reset it.
                     btnSetScan.Enabled = True
