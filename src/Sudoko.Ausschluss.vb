@@ -16,14 +16,14 @@ Partial Public Class Sudoko
         Dim count2Row As Integer 'Markiert Zeile, in der Ziffer steht (aktuell keine Verwendung)
         Dim count2Col As Integer 'Markiert Spalte, in der Ziffer zuletzt gefunden wurde
         Dim minZeile, minSpalte As Integer
-        Dim aktSpalte, aktZeile, z, s As Integer
+        Dim aktZeile, aktBlock, z, s As Integer
         Dim fuellen As Boolean
         Dim change, marked As Integer
 
-        For aktZeile = 1 To 9
-            ' First row of the frame. Example: aktZeile = 5 gives Int(4 / 3) * 3 + 1 = 4.
-            minZeile = Int((aktZeile - 1) / 3) * 3 + 1 '1,1,1,4,4,4,7,7,7
-            minSpalte = ((aktZeile - 1) Mod 3) * 3 + 1 '1,4,7,1,4,7,1,4,7
+        For aktBlock = 1 To 9
+            ' First row of the frame. Example: aktBlock = 5 gives Int(4 / 3) * 3 + 1 = 4.
+            minZeile = Int((aktBlock - 1) / 3) * 3 + 1 '1,1,1,4,4,4,7,7,7
+            minSpalte = ((aktBlock - 1) Mod 3) * 3 + 1 '1,4,7,1,4,7,1,4,7
 
             For z = 1 To 9
                 ' Index 0 is never used; rows, columns and digits 1..9 index the arrays directly,
@@ -32,11 +32,11 @@ Partial Public Class Sudoko
                 Array.Clear(arrCount2, 1, 9)
                 count2Col = minSpalte
                 ''count possible cands
-                For aktSpalte = minZeile To minZeile + 2
+                For aktZeile = minZeile To minZeile + 2
                     For s = minSpalte To minSpalte + 2               'count cands in 3x3 frame
-                        If find_Ziffer(z.ToString(), aktSpalte, s) = 1 Then
-                            arrCount1(aktSpalte) += 1
-                            count2Row = aktSpalte
+                        If find_Ziffer(z.ToString(), aktZeile, s) = 1 Then
+                            arrCount1(aktZeile) += 1
+                            count2Row = aktZeile
                             arrCount2(s) += 1
                             count2Col = s
                         End If
@@ -57,8 +57,8 @@ Partial Public Class Sudoko
                 Next
                 'search ziffer outside current row, is cand in current trow
                 Count1 = 0
-                For aktSpalte = 1 To 9
-                    Count1 += find_Ziffer(z.ToString(), aktSpalte, count2Col)
+                For aktZeile = 1 To 9
+                    Count1 += find_Ziffer(z.ToString(), aktZeile, count2Col)
                 Next
                 If Count1 = arrCount1(count2Col) Then fuellen = True
 
@@ -68,36 +68,36 @@ Partial Public Class Sudoko
                     marked = 0
                     ' change counts candidate z in unsolved cells of the whole column; marked
                     ' counts the same within the frame's three rows.
-                    For aktSpalte = 1 To 9 'col
-                        If arrFeld(aktSpalte, count2Col).length > 1 Then change += find_Ziffer(z.ToString(), aktSpalte, count2Col)
+                    For aktZeile = 1 To 9 'col
+                        If arrFeld(aktZeile, count2Col).length > 1 Then change += find_Ziffer(z.ToString(), aktZeile, count2Col)
                     Next
-                    For aktSpalte = minZeile To minZeile + 2 'row
-                        If arrFeld(aktSpalte, count2Col).length > 1 Then marked += find_Ziffer(z.ToString(), aktSpalte, count2Col)
+                    For aktZeile = minZeile To minZeile + 2 'row
+                        If arrFeld(aktZeile, count2Col).length > 1 Then marked += find_Ziffer(z.ToString(), aktZeile, count2Col)
                     Next
                     ' A larger column total means z also appears outside the frame in that column,
                     ' so there is something to rule out.
                     If change > marked Then
-                        For aktSpalte = 1 To 9 'col
-                            If find_Ziffer(z.ToString(), aktSpalte, count2Col) = 1 And arrFeld(aktSpalte, count2Col).length > 1 Then
+                        For aktZeile = 1 To 9 'col
+                            If find_Ziffer(z.ToString(), aktZeile, count2Col) = 1 And arrFeld(aktZeile, count2Col).length > 1 Then
                                 If delete = False Then
-                                    arrTBox(aktSpalte, count2Col).forecolor = Color.Orange
+                                    arrTBox(aktZeile, count2Col).forecolor = Color.Orange
                                 Else
                                     ' Only cells outside the frame are erased; the frame's own
                                     ' cells keep their candidate.
-                                    If aktSpalte < minZeile Or aktSpalte > minZeile + 2 Then
-                                        erase_Kandidat(z.ToString(), arrFeld(aktSpalte, count2Col), aktSpalte, count2Col, arrTBox(aktSpalte, count2Col))
+                                    If aktZeile < minZeile Or aktZeile > minZeile + 2 Then
+                                        erase_Kandidat(z.ToString(), arrFeld(aktZeile, count2Col), aktZeile, count2Col, arrTBox(aktZeile, count2Col))
                                     End If
                                 End If
                             End If
                         Next
-                        For aktSpalte = minZeile To minZeile + 2 'row
-                            If find_Ziffer(z.ToString(), aktSpalte, count2Col) = 1 And arrFeld(aktSpalte, count2Col).length > 1 Then
+                        For aktZeile = minZeile To minZeile + 2 'row
+                            If find_Ziffer(z.ToString(), aktZeile, count2Col) = 1 And arrFeld(aktZeile, count2Col).length > 1 Then
                                 If delete = False Then
-                                    arrTBox(aktSpalte, count2Col).forecolor = Color.Red
+                                    arrTBox(aktZeile, count2Col).forecolor = Color.Red
                                 Else
                                     ' On the delete pass the frame's own cells, shown red while
                                     ' marking, go back to black.
-                                    arrTBox(aktSpalte, count2Col).forecolor = Color.Black
+                                    arrTBox(aktZeile, count2Col).forecolor = Color.Black
                                 End If
                             End If
                         Next
@@ -116,7 +116,7 @@ Partial Public Class Sudoko
     Private Function show_ZBauss(ByVal delete As Boolean) As Boolean
         'Vergleicht gleiche Zeile, aber in anderem 3x3-Bereich
         Dim arrCountStart As Array = Array.CreateInstance(GetType(Int32), 4) 'Markiert die Bereiche, in denen die Ziffer steht
-        Dim marked As Integer, aktBereichRow As Integer, aktBereichCol As Integer
+        Dim marked As Integer, aktBereichRow As Integer, minZeile As Integer
         Dim aktSpalte, aktZeile, z As Integer
         Dim valid, delBereich As Boolean
 
@@ -153,10 +153,10 @@ Partial Public Class Sudoko
                 ' segment's first column. Example: z only in columns 4..6 gives marked = 4.
                 If arrCountStart(1) + arrCountStart(2) + arrCountStart(3) = 1 Then 'arr_CountStart
                     'finde bereichs-zeile, in der 1. ziffer steht
-                    aktBereichCol = Int((aktZeile - 1) / 3) * 3 + 1 '1,1,1,4,4,4,7,7,7 minZeile
+                    minZeile = Int((aktZeile - 1) / 3) * 3 + 1 '1,1,1,4,4,4,7,7,7
                     ' für je 3 Spalten aktueller bereich gleiche Ziffer suchen: 
                     ' finde Ziff im aktuellen zeilBereich in anderer Zeile
-                    For aktBereichRow = aktBereichCol To aktBereichCol + 2
+                    For aktBereichRow = minZeile To minZeile + 2
                         'prüfe komplette bereichzeile, equivalent of arrCount1
                         For aktSpalte = marked To marked + 2
                             If find_Ziffer(z.ToString(), aktBereichRow, aktSpalte) = 1 And arrFeld(aktBereichRow, aktSpalte).length > 1 Then
@@ -168,7 +168,7 @@ Partial Public Class Sudoko
                     Next
                     If valid = True Then
                         'check all cells in current row/col to enable deletereset
-                        For aktBereichRow = aktBereichCol To aktBereichCol + 2
+                        For aktBereichRow = minZeile To minZeile + 2
                             For aktSpalte = marked To marked + 2
                                 If find_Ziffer(z.ToString(), aktBereichRow, aktSpalte) = 1 And arrFeld(aktBereichRow, aktSpalte).length > 1 Then
                                     If delete = False Then
@@ -204,7 +204,7 @@ Partial Public Class Sudoko
     Private Function show_SBauss(ByVal delete As Boolean) As Boolean
         'Vergleicht gleiche 3x3-Bereiche, aber in anderer Spalte
         Dim arrCountStart As Array = Array.CreateInstance(GetType(Int32), 4) 'Markiert die Bereiche, in denen die Ziffer steht
-        Dim marked As Integer, aktBereichRow As Integer, aktBereichCol As Integer
+        Dim marked As Integer, minSpalte As Integer, aktBereichCol As Integer
         Dim aktSpalte, aktZeile, z As Integer
         Dim valid, delBereich As Boolean
 
@@ -238,10 +238,10 @@ Partial Public Class Sudoko
                 ' marked is the first row of the only segment holding z, set on this same pass.
                 If arrCountStart(1) + arrCountStart(2) + arrCountStart(3) = 1 Then 'arr_CountStart
                     'finde bereichs-spalte, in der 1. ziffer steht
-                    aktBereichRow = Int((aktSpalte - 1) / 3) * 3 + 1 '1,1,1,4,4,4,7,7,7 minSpalte
+                    minSpalte = Int((aktSpalte - 1) / 3) * 3 + 1 '1,1,1,4,4,4,7,7,7
                     ' für je 3 Zeilen aktueller bereich gleiche Ziffer suchen: 
                     ' finde Ziff im aktuellen spaltBereich in anderer Spalte
-                    For aktBereichCol = aktBereichRow To aktBereichRow + 2
+                    For aktBereichCol = minSpalte To minSpalte + 2
                         'prüfe komplette bereichspalte
                         For aktZeile = marked To marked + 2
                             If find_Ziffer(z.ToString(), aktZeile, aktBereichCol) = 1 And arrFeld(aktZeile, aktBereichCol).length > 1 Then
@@ -253,7 +253,7 @@ Partial Public Class Sudoko
                     Next
                     If valid = True Then
                         'check all cells in current row/col to enable deletereset
-                        For aktBereichCol = aktBereichRow To aktBereichRow + 2
+                        For aktBereichCol = minSpalte To minSpalte + 2
                             For aktZeile = marked To marked + 2
                                 If find_Ziffer(z.ToString(), aktZeile, aktBereichCol) = 1 And arrFeld(aktZeile, aktBereichCol).length > 1 Then
                                     If delete = False Then

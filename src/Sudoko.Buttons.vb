@@ -399,14 +399,14 @@ Partial Public Class Sudoko
     End Sub
     '_____________________________________________________________________________________________________________________
     Private Sub btnShowSBauss_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnShowSBauss.Click
-        Dim isZauss As Boolean
+        Dim isSauss As Boolean
 
         _KandVisible = True
         fill_Kandidaten()
         black_Kandidaten()
-        isZauss = show_SBauss(False)
+        isSauss = show_SBauss(False)
         black_Buttons()
-        If isZauss Then
+        If isSauss Then
             btnShowSBauss.ForeColor = Color.Red
             btnElimSBauss.Enabled = True
             btnElimSBauss.ForeColor = Color.Orange

@@ -226,7 +226,7 @@ Partial Public Class Sudoko
     ''' found.
     ''' </summary>
     Private Function show_BZauss(ByVal delete As Boolean) As Boolean
-        Dim zz, sp, ya, yb As Integer
+        Dim zz, sp, ziffer, aktBlock As Integer
         Dim eintrag, gefunden As Boolean
 
         Dim p, q As Integer
@@ -236,11 +236,11 @@ Partial Public Class Sudoko
         Dim arrZeile As Array = Array.CreateInstance(GetType(Integer), 10)
         Dim arrSpalte As Array = Array.CreateInstance(GetType(Integer), 10)
 
-        For yb = 1 To 9
-            ' For example, yb 5 gives row Int(4/3)*3+1 = 4 and column (4 Mod 3)*3+1 = 4.
-            block_Zeile = Int((yb - 1) / 3) * 3 + 1 '= obere Koordinate jeden Blocks
-            block_Spalte = ((yb - 1) Mod 3) * 3 + 1 '= linke Koordinate jeden Blocks
-            For ya = 1 To 9
+        For aktBlock = 1 To 9
+            ' For example, aktBlock 5 gives row Int(4/3)*3+1 = 4 and column (4 Mod 3)*3+1 = 4.
+            block_Zeile = Int((aktBlock - 1) / 3) * 3 + 1 '= obere Koordinate jeden Blocks
+            block_Spalte = ((aktBlock - 1) Mod 3) * 3 + 1 '= linke Koordinate jeden Blocks
+            For ziffer = 1 To 9
                 ' Index 0 is never used, so only slots 1 to 9 are cleared.
                 Array.Clear(arrZeile, 1, 9)
                 Array.Clear(arrZeile, 1, 9)
@@ -252,7 +252,7 @@ Partial Public Class Sudoko
                     For p = block_Spalte To block_Spalte + 2
                         ' A result of 1 counts as the digit being present. zz and sp keep the last
                         ' such cell.
-                        If find_Ziffer(ya.ToString, q, p) = 1 Then
+                        If find_Ziffer(ziffer.ToString, q, p) = 1 Then
                             arrZeile(q) += 1 : zz = q
                             arrSpalte(p) += 1 : sp = p
                         End If
@@ -269,7 +269,7 @@ Partial Public Class Sudoko
 
                 Dim Faktor As Integer = 0
                 For p = 1 To 9
-                    Faktor += find_Ziffer(ya.ToString, zz, p)
+                    Faktor += find_Ziffer(ziffer.ToString, zz, p)
                 Next
                 ' If every occurrence in row zz lies inside the block, there is nothing outside it
                 ' to remove.
@@ -280,10 +280,10 @@ Partial Public Class Sudoko
                     Dim Faktor_uZ As Integer = 0
 
                     For p = 1 To 9
-                        If arrFeld(zz, p).length > 1 Then Faktor_oZ += find_Ziffer(ya.ToString, zz, p)
+                        If arrFeld(zz, p).length > 1 Then Faktor_oZ += find_Ziffer(ziffer.ToString, zz, p)
                     Next
                     For p = block_Spalte To block_Spalte + 2
-                        If arrFeld(zz, p).length > 1 Then Faktor_uZ += find_Ziffer(ya.ToString, zz, p)
+                        If arrFeld(zz, p).length > 1 Then Faktor_uZ += find_Ziffer(ziffer.ToString, zz, p)
                     Next
 
                     ' More open-cell candidates in the whole row than in the block's part means
@@ -291,14 +291,14 @@ Partial Public Class Sudoko
                     If Faktor_oZ > Faktor_uZ Then '= Block-Zeilenausschluß
                         '"Kand. eintragen"
                         For p = 1 To 9
-                            If find_Ziffer(ya.ToString, zz, p) = 1 And arrFeld(zz, p).length > 1 Then
+                            If find_Ziffer(ziffer.ToString, zz, p) = 1 And arrFeld(zz, p).length > 1 Then
                                 If Not delete Then
                                     arrTBox(zz, p).forecolor = Color.Orange
                                 Else
                                     ' Only candidates outside the block are erased, those the
                                     ' marking pass colours orange. In-block cells prove the rule.
                                     If p < block_Spalte Or p > block_Spalte + 2 Then
-                                        erase_Kandidat(ya.ToString, arrFeld(zz, p), zz, p, arrTBox(zz, p))
+                                        erase_Kandidat(ziffer.ToString, arrFeld(zz, p), zz, p, arrTBox(zz, p))
                                     End If
                                 End If
                             End If
@@ -306,7 +306,7 @@ Partial Public Class Sudoko
                         ' The in-block cells that prove the rule are marked red. On delete they
                         ' are reset to black.
                         For p = block_Spalte To block_Spalte + 2
-                            If find_Ziffer(ya.ToString, zz, p) = 1 And arrFeld(zz, p).length > 1 Then
+                            If find_Ziffer(ziffer.ToString, zz, p) = 1 And arrFeld(zz, p).length > 1 Then
                                 If Not delete Then
                                     arrTBox(zz, p).forecolor = Color.Red
                                 Else
