@@ -18,18 +18,18 @@ Partial Public Class Sudoko
         Dim zeile, zeile2 As Integer
         Const arrMin As Integer = 10
         ' Room for a whole unit: more matching cells than anzahl fit too, and make no group.
-        Dim arrZaehl2 As Array = Array.CreateInstance(GetType(Integer), arrMin)
-        Dim arrZaehl4 As Array = Array.CreateInstance(GetType(Integer), arrMin)
+        Dim arrGruppeZeile As Array = Array.CreateInstance(GetType(Integer), arrMin)
+        Dim arrGruppeSpalte As Array = Array.CreateInstance(GetType(Integer), arrMin)
         Dim kandidaten As String                             ' Relais für den Kandidatenstring
 
         ' Überprüfe alle Y-Kanten
         For zeile = 1 To 9
             For spalte = 1 To 9
                 ' Each cell with exactly anzahl candidates starts a fresh group, marked red only if
-                ' it affects a cell itself. Index 0 of arrZaehl4 is that seed cell.
+                ' it affects a cell itself. Index 0 of arrGruppeSpalte is that seed cell.
                 treffer = 0
                 delete_lock = False
-                If arrFeld(zeile, spalte).length = anzahl Then arrZaehl4(treffer) = spalte : treffer = 1 : kandidaten = arrFeld(zeile, spalte)
+                If arrFeld(zeile, spalte).length = anzahl Then arrGruppeSpalte(treffer) = spalte : treffer = 1 : kandidaten = arrFeld(zeile, spalte)
                 If treffer = 1 Then
                     For spalte2 = 1 To 9
                         If spalte <> spalte2 Then
@@ -38,7 +38,7 @@ Partial Public Class Sudoko
                             If arrFeld(zeile, spalte2).length <= anzahl And arrFeld(zeile, spalte2).length > 1 Then
                                 If spalte <> spalte2 Then
                                     abweichend = Not check_SubMenge(kandidaten, arrFeld(zeile, spalte2))
-                                    If Not abweichend Then arrZaehl4(treffer) = spalte2 : treffer += 1
+                                    If Not abweichend Then arrGruppeSpalte(treffer) = spalte2 : treffer += 1
                                 End If
                             End If
                         End If
@@ -52,7 +52,7 @@ Partial Public Class Sudoko
                             ' The group's own cells are skipped, so only the other cells in
                             ' the row are touched.
                             For i = 0 To treffer - 1
-                                If arrZaehl4(i) = spalte2 Then gefunden = True
+                                If arrGruppeSpalte(i) = spalte2 Then gefunden = True
                             Next
                             If Not gefunden Then
                                 ' Only cells that check_SchnittMenge reports for the group's
@@ -77,9 +77,9 @@ Partial Public Class Sudoko
                             For k = 0 To anzahl - 1
                                 If Not delete Then
                                     markiert = True
-                                    arrTBox(zeile, arrZaehl4(k)).forecolor = Color.Red
-                                    arrTBox(zeile, arrZaehl4(k)).forecolor = Color.Red
-                                    arrTBox(zeile, arrZaehl4(k)).forecolor = Color.Red
+                                    arrTBox(zeile, arrGruppeSpalte(k)).forecolor = Color.Red
+                                    arrTBox(zeile, arrGruppeSpalte(k)).forecolor = Color.Red
+                                    arrTBox(zeile, arrGruppeSpalte(k)).forecolor = Color.Red
                                 End If
                             Next
                         End If
@@ -93,14 +93,14 @@ Partial Public Class Sudoko
             For zeile = 1 To 9
                 treffer = 0
                 delete_lock = False
-                ' arrZaehl2 holds the group's row numbers here. Index 0 is the seed cell.
-                If arrFeld(zeile, spalte).length = anzahl Then arrZaehl2(treffer) = zeile : treffer = 1 : kandidaten = arrFeld(zeile, spalte)
+                ' arrGruppeZeile holds the group's row numbers here. Index 0 is the seed cell.
+                If arrFeld(zeile, spalte).length = anzahl Then arrGruppeZeile(treffer) = zeile : treffer = 1 : kandidaten = arrFeld(zeile, spalte)
                 If treffer = 1 Then
                     For zeile2 = 1 To 9
                         If arrFeld(zeile2, spalte).length <= anzahl And arrFeld(zeile2, spalte).length > 1 Then
                             If zeile <> zeile2 Then
                                 abweichend = Not check_SubMenge(kandidaten, arrFeld(zeile2, spalte))
-                                If Not abweichend Then arrZaehl2(treffer) = zeile2 : treffer += 1
+                                If Not abweichend Then arrGruppeZeile(treffer) = zeile2 : treffer += 1
                             End If
                         End If
                     Next
@@ -110,7 +110,7 @@ Partial Public Class Sudoko
                         For zeile2 = 1 To 9
                             gefunden = False
                             For i = 0 To treffer - 1
-                                If arrZaehl2(i) = zeile2 Then gefunden = True
+                                If arrGruppeZeile(i) = zeile2 Then gefunden = True
                             Next
                             If Not gefunden Then
                                 gefunden = check_SchnittMenge(arrFeld(zeile2, spalte), kandidaten)
@@ -131,9 +131,9 @@ Partial Public Class Sudoko
                             For k = 0 To anzahl - 1
                                 If Not delete Then
                                     markiert = True
-                                    arrTBox(arrZaehl2(k), spalte).forecolor = Color.Red
-                                    arrTBox(arrZaehl2(k), spalte).forecolor = Color.Red
-                                    arrTBox(arrZaehl2(k), spalte).forecolor = Color.Red
+                                    arrTBox(arrGruppeZeile(k), spalte).forecolor = Color.Red
+                                    arrTBox(arrGruppeZeile(k), spalte).forecolor = Color.Red
+                                    arrTBox(arrGruppeZeile(k), spalte).forecolor = Color.Red
                                 End If
                             Next
                         End If
@@ -153,10 +153,10 @@ Partial Public Class Sudoko
                     treffer = 0
                     delete_lock = False
                     If arrFeld(zeile, spalte).length = anzahl Then
-                        ' Box groups store a row in arrZaehl2 and a column in arrZaehl4 at the
+                        ' Box groups store a row in arrGruppeZeile and a column in arrGruppeSpalte at the
                         ' same index. Both are compared as a pair further down.
-                        arrZaehl2(treffer) = zeile
-                        arrZaehl4(treffer) = spalte
+                        arrGruppeZeile(treffer) = zeile
+                        arrGruppeSpalte(treffer) = spalte
                         treffer = 1
                         kandidaten = arrFeld(zeile, spalte)
                     End If
@@ -168,8 +168,8 @@ Partial Public Class Sudoko
                                     If Not (spalte = spalte2 And zeile = zeile2) Then
                                         abweichend = Not check_SubMenge(kandidaten, arrFeld(zeile2, spalte2))
                                         If Not abweichend Then
-                                            arrZaehl2(treffer) = zeile2
-                                            arrZaehl4(treffer) = spalte2
+                                            arrGruppeZeile(treffer) = zeile2
+                                            arrGruppeSpalte(treffer) = spalte2
                                             treffer += 1
                                         End If
                                     End If
@@ -184,7 +184,7 @@ Partial Public Class Sudoko
                                     For i = 0 To treffer - 1
                                         ' A cell is a group member only if row and column
                                         ' match at the same index.
-                                        If arrZaehl2(i) = zeile2 And arrZaehl4(i) = spalte2 Then gefunden = True
+                                        If arrGruppeZeile(i) = zeile2 And arrGruppeSpalte(i) = spalte2 Then gefunden = True
                                     Next
                                     If Not gefunden Then
                                         gefunden = check_SchnittMenge(arrFeld(zeile2, spalte2), kandidaten)
@@ -208,9 +208,9 @@ Partial Public Class Sudoko
                                 For k = 0 To anzahl - 1
                                     If Not delete Then
                                         markiert = True
-                                        arrTBox(arrZaehl2(k), arrZaehl4(k)).forecolor = Color.Red
-                                        arrTBox(arrZaehl2(k), arrZaehl4(k)).forecolor = Color.Red
-                                        arrTBox(arrZaehl2(k), arrZaehl4(k)).forecolor = Color.Red
+                                        arrTBox(arrGruppeZeile(k), arrGruppeSpalte(k)).forecolor = Color.Red
+                                        arrTBox(arrGruppeZeile(k), arrGruppeSpalte(k)).forecolor = Color.Red
+                                        arrTBox(arrGruppeZeile(k), arrGruppeSpalte(k)).forecolor = Color.Red
                                     End If
                                 Next
                             End If

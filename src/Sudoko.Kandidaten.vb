@@ -53,7 +53,7 @@ Partial Public Class Sudoko
     ''' </summary>
     Private Function Count_Kandidaten(ByVal ziffer As String, ByVal show As Boolean) As Boolean
         Dim i As Integer, kBlock As Integer, kSpalte As Integer, cntKand As Integer, ko As Boolean
-        Dim zi As Integer, sp As Integer, lChar As Integer, k As Integer, j As Integer
+        Dim zi As Integer, sp As Integer, kZeile As Integer, k As Integer, j As Integer
         For i = 1 To 9
             cntKand = 0
             For j = 1 To 9
@@ -113,9 +113,9 @@ Partial Public Class Sudoko
             ' Maps blocks 1 to 9 to their top-left cell, row-major. For example, block 5 gives
             ' Int(4 / 3) * 3 + 1 = 4 and (4 Mod 3) * 3 + 1 = 4, so it starts at (4, 4). The "/" is
             ' floating division, so Int is needed to floor it.
-            lChar = Int((kBlock - 1) / 3) * 3 + 1
+            kZeile = Int((kBlock - 1) / 3) * 3 + 1
             kSpalte = ((kBlock - 1) Mod 3) * 3 + 1
-            For i = lChar To lChar + 2
+            For i = kZeile To kZeile + 2
                 For j = kSpalte To kSpalte + 2
                     For k = 0 To arrFeld(i, j).length - 1
                         If arrFeld(i, j).substring(k, 1) = ziffer Then
@@ -147,17 +147,17 @@ Partial Public Class Sudoko
     ''' they are.
     ''' </summary>
     Private Sub reduce_NachbarKand(ByVal zeile As Integer, ByVal spalte As Integer)
-        Dim kind1 As String = arrFeld(zeile, spalte), j As Integer, ii As Integer, jj As Integer
+        Dim ziffer As String = arrFeld(zeile, spalte), j As Integer, ii As Integer, jj As Integer
         For j = 1 To 9
             If j <> spalte Then
                 If arrFeld(zeile, j).length > 1 Then _
-                    erase_Kandidat(kind1, arrFeld(zeile, j), zeile, j, arrTBox(zeile, j))
+                    erase_Kandidat(ziffer, arrFeld(zeile, j), zeile, j, arrTBox(zeile, j))
             End If
         Next
         For j = 1 To 9
             If j <> zeile Then
                 If arrFeld(j, spalte).length > 1 Then _
-                    erase_Kandidat(kind1, arrFeld(j, spalte), j, spalte, arrTBox(j, spalte))
+                    erase_Kandidat(ziffer, arrFeld(j, spalte), j, spalte, arrTBox(j, spalte))
             End If
         Next
         ' Start of the block that holds the cell. For example, zeile 5 gives 5 - (4 Mod 3) = 4, so
@@ -168,7 +168,7 @@ Partial Public Class Sudoko
                 ' block pass only needs the remaining four cells.
                 If ii <> zeile And jj <> spalte Then
                     If arrFeld(ii, jj).length > 1 Then _
-                        erase_Kandidat(kind1, arrFeld(ii, jj), ii, jj, arrTBox(ii, jj))
+                        erase_Kandidat(ziffer, arrFeld(ii, jj), ii, jj, arrTBox(ii, jj))
                 End If
             Next
         Next
