@@ -243,7 +243,7 @@ Partial Public Class Sudoko
             For ziffer = 1 To 9
                 ' Index 0 is never used, so only slots 1 to 9 are cleared.
                 Array.Clear(arrZeile, 1, 9)
-                Array.Clear(arrZeile, 1, 9)
+                Array.Clear(arrSpalte, 1, 9)
                 ' A digit with no cell in the block leaves zz on the block's top row, whose count 0
                 ' rules the block out below.
                 zz = block_Zeile

@@ -36,10 +36,8 @@ Partial Public Class Sudoko
                             ' Cells with one candidate or more than anzahl candidates can
                             ' never join the group.
                             If arrFeld(zeile, spalte2).length <= anzahl And arrFeld(zeile, spalte2).length > 1 Then
-                                If spalte <> spalte2 Then
-                                    abweichend = Not check_SubMenge(kandidaten, arrFeld(zeile, spalte2))
-                                    If Not abweichend Then arrGruppeSpalte(treffer) = spalte2 : treffer += 1
-                                End If
+                                abweichend = Not check_SubMenge(kandidaten, arrFeld(zeile, spalte2))
+                                If Not abweichend Then arrGruppeSpalte(treffer) = spalte2 : treffer += 1
                             End If
                         End If
                     Next
@@ -65,7 +63,6 @@ Partial Public Class Sudoko
                                         erase_Kandidat(kandidaten, arrFeld(zeile, spalte2), zeile, spalte2, arrTBox(zeile, spalte2))
                                     Else
                                         arrTBox(zeile, spalte2).forecolor = Color.Orange
-                                        gefunden = True
                                     End If
                                     delete_lock = True
                                 End If
@@ -77,8 +74,6 @@ Partial Public Class Sudoko
                             For k = 0 To anzahl - 1
                                 If Not delete Then
                                     markiert = True
-                                    arrTBox(zeile, arrGruppeSpalte(k)).forecolor = Color.Red
-                                    arrTBox(zeile, arrGruppeSpalte(k)).forecolor = Color.Red
                                     arrTBox(zeile, arrGruppeSpalte(k)).forecolor = Color.Red
                                 End If
                             Next
@@ -119,7 +114,6 @@ Partial Public Class Sudoko
                                         erase_Kandidat(kandidaten, arrFeld(zeile2, spalte), zeile2, spalte, arrTBox(zeile2, spalte))
                                     Else
                                         arrTBox(zeile2, spalte).forecolor = Color.Orange
-                                        gefunden = True
                                     End If
                                     delete_lock = True
                                 End If
@@ -131,8 +125,6 @@ Partial Public Class Sudoko
                             For k = 0 To anzahl - 1
                                 If Not delete Then
                                     markiert = True
-                                    arrTBox(arrGruppeZeile(k), spalte).forecolor = Color.Red
-                                    arrTBox(arrGruppeZeile(k), spalte).forecolor = Color.Red
                                     arrTBox(arrGruppeZeile(k), spalte).forecolor = Color.Red
                                 End If
                             Next
@@ -193,7 +185,6 @@ Partial Public Class Sudoko
                                                 erase_Kandidat(kandidaten, arrFeld(zeile2, spalte2), zeile2, spalte2, arrTBox(zeile2, spalte2))
                                             Else
                                                 arrTBox(zeile2, spalte2).forecolor = Color.Orange
-                                                gefunden = True
                                             End If
                                             ' Set as soon as any cell in the box was affected.
                                             ' The red marking below depends on it.
@@ -208,8 +199,6 @@ Partial Public Class Sudoko
                                 For k = 0 To anzahl - 1
                                     If Not delete Then
                                         markiert = True
-                                        arrTBox(arrGruppeZeile(k), arrGruppeSpalte(k)).forecolor = Color.Red
-                                        arrTBox(arrGruppeZeile(k), arrGruppeSpalte(k)).forecolor = Color.Red
                                         arrTBox(arrGruppeZeile(k), arrGruppeSpalte(k)).forecolor = Color.Red
                                     End If
                                 Next
