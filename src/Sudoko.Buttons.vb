@@ -594,32 +594,32 @@ Partial Public Class Sudoko
         ' Tab wäre einfacher, nur springt er den Klick auf, da irgendwelche
         ' Enter's nicht angepasst werden konnten
         If e.KeyCode = Keys.Enter Then
-            Dim i, j, sp, zl As Integer
+            Dim i, j, zeile, spalte As Integer
 
             For i = 1 To 9
                 For j = 1 To 9
                     If sender.Name = arrTBox(i, j).name Then
-                        ' sp takes the row and zl the column. After r9s9 focus wraps to r1s1.
+                        ' zeile and spalte are the next cell. After r9s9 focus wraps to r1s1.
                         ' After column 9 it moves to column 1 of the next row, e.g. r3s9 goes to
                         ' r4s1.
                         If ((i = 9) And (j = 9)) Then
-                            sp = 1
-                            zl = 1
+                            zeile = 1
+                            spalte = 1
                         ElseIf j = 9 Then
-                            sp = i + 1
-                            zl = 1
+                            zeile = i + 1
+                            spalte = 1
                         Else
-                            sp = i
-                            zl = j + 1
+                            zeile = i
+                            spalte = j + 1
                         End If
-                        arrTBox(sp, zl).focus()
+                        arrTBox(zeile, spalte).focus()
                         Exit For
                     End If
                 Next
-                ' zl stays 0 until the sender is matched and is then at least 1, so this leaves
+                ' spalte stays 0 until the sender is matched and is then at least 1, so this leaves
                 ' the outer loop only after a match. If nothing matches, all 81 cells are checked
                 ' and focus does not move.
-                If zl > 0 Then Exit For ' then finished
+                If spalte > 0 Then Exit For ' then finished
             Next
         End If
     End Sub
