@@ -189,10 +189,6 @@ Partial Public Class Sudoko
     Friend WithEvents r9s2 As System.Windows.Forms.TextBox
     Friend WithEvents r9s3 As System.Windows.Forms.TextBox
 
-    ''' <summary>
-    ''' arrAusschluss has no As clause and nothing follows it, so it is typed Object, not Array like
-    ''' the other fields on this line.
-    ''' </summary>
     Dim arrLinieS As Array
     Dim arrLinieZ As Array
     Dim arrTwin As Array
