@@ -254,7 +254,7 @@ Partial Public Class Sudoko
 
         '7.) Scan: Check Möglichkeit 3, 
         'alle Reihen einzeln durchgehen
-        For aussenR As Integer = 1 To 9
+        For aktBlock As Integer = 1 To 9
 
             ziffer_ok = False
 
@@ -264,8 +264,8 @@ Partial Public Class Sudoko
 
             'bool Ziffer_Ok setzen, je nachdem ob Ziffer in Randreihe vorhanden ist
             ' (oder bereits ausgeschlossen)
-            bl_zeile = Int((aussenR - 1) / 3) * 3 + 1
-            bl_spalte = ((aussenR - 1) Mod 3) * 3 + 1
+            bl_zeile = Int((aktBlock - 1) / 3) * 3 + 1
+            bl_spalte = ((aktBlock - 1) Mod 3) * 3 + 1
 
             'alle Felder in einer Blockreihe durchgehen
             For z As Integer = bl_zeile To bl_zeile + 2
@@ -379,7 +379,7 @@ Partial Public Class Sudoko
 
         '7.) Scan: Check Möglichkeit 3, 
         'alle Reihen einzeln durchgehen
-        For aussenR As Integer = 1 To 9
+        For aktBlock As Integer = 1 To 9
 
             ziffer_ok = False
 
@@ -387,8 +387,8 @@ Partial Public Class Sudoko
 
             'bool Ziffer_Ok setzen, je nachdem ob Ziffer in Randreihe vorhanden ist
             ' (oder bereits ausgeschlossen)
-            bl_zeile = Int((aussenR - 1) / 3) * 3 + 1
-            bl_spalte = ((aussenR - 1) Mod 3) * 3 + 1
+            bl_zeile = Int((aktBlock - 1) / 3) * 3 + 1
+            bl_spalte = ((aktBlock - 1) Mod 3) * 3 + 1
 
             'alle Felder in einer Blockreihe durchgehen
             For z As Integer = bl_zeile To bl_zeile + 2
