@@ -145,8 +145,8 @@ Partial Public Class Sudoko
                     treffer = 0
                     delete_lock = False
                     If arrFeld(zeile, spalte).length = anzahl Then
-                        ' Box groups store a row in arrGruppeZeile and a column in arrGruppeSpalte at the
-                        ' same index. Both are compared as a pair further down.
+                        ' Box groups store a row in arrGruppeZeile and a column in
+                        ' arrGruppeSpalte at the same index. Both are compared as a pair further down.
                         arrGruppeZeile(treffer) = zeile
                         arrGruppeSpalte(treffer) = spalte
                         treffer = 1
